@@ -1,0 +1,6 @@
+''' <summary>
+''' Has no members, so an instance carries no state or behaviour.
+''' </summary>
+Public Class Database
+
+End Class
