@@ -363,6 +363,8 @@ namespace BetterEditBox
 		}
 		private void dtpDate_ValueChanged(object sender, EventArgs e)
 		{
+			// Mono raises no TextChanged when the value changes, so the box is filled here too.
+			dtpDate_TextChanged(sender, e);
 			if (ValueChangedEvent != null)
 			{
 				ValueChangedEvent(RuntimeHelpers.GetObjectValue(sender), e);

@@ -20,8 +20,6 @@ Partial Module CodeModule
     Public Disconnetime As Boolean
     Public startTime As Date
     Public thecurrencymanager As CurrencyManager
-    Public Const masterUser As String = "<MASTER_USER>"
-    Public Const masterPwd As String = "<MASTER_PASSWORD>"
     Public users() As String
     Public pwds() As String
     Public userscopy() As String
@@ -32,7 +30,6 @@ Partial Module CodeModule
     Public calendates() As String
     Public ayindex As Integer
     Public iconter As Integer
-    Public Const SELECTION_COLOUR As Integer = 8421376
     Public Const ALLOCATION_FRM As Short = 0
     Public Const DEFINITION_FRM As Short = 1
     Public Const UPLOAD_FRM As Short = 2

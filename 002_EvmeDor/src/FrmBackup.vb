@@ -339,6 +339,14 @@ Public Class FrmBackup
         clsLog.NewLogEntry(Now, "Destination path changed.")
     End Sub
 
+    Private Sub mnuShowHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuShowHide.Click
+        AppVisible = Not AppVisible
+    End Sub
+
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
+    End Sub
+
     Private Sub tbBackupTime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbBackupTime.TextChanged
 
     End Sub
@@ -350,7 +358,7 @@ Public Class FrmBackup
         End If
 
         Dim frmBackup As New FrmBackup
-        Dim objLog As New clsLogging(frmBackup.tbDest.Text)
+        Dim objLog As New clsLogging(New clsReg().DestPath)
 
         objLog.NewSession()
         objLog.NewLogEntry(Now, "Application started.")

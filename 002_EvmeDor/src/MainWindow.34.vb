@@ -201,7 +201,7 @@ Partial Friend Class mainWindow
         GetCalender()
 
     End Sub
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         TabCopy = CurrentTab
         If CurrentTab = 3 Then
@@ -220,7 +220,7 @@ Partial Friend Class mainWindow
         End If
 
     End Sub
-    Private Sub LocationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub LocationsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         InterrogationMode()
 
     End Sub
@@ -343,7 +343,7 @@ Partial Friend Class mainWindow
         MskExt.Visible = True
         ChkSelectAll.Visible = True
     End Sub
-    Private Sub LogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub LogToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Blocks this window until the log screen is closed.
         FrmLog.ShowDialog()
 
@@ -676,7 +676,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Shown without blocking, unlike the log screen, so the main window stays usable while the
         ' backup screen is open.
         FrmBackup.Show()

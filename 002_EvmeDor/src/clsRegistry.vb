@@ -188,7 +188,7 @@ Public Class Startup
         End If
 
         mainForm = New FrmBackup
-        Logger = New clsLogging(mainForm.tbDest.Text)
+        Logger = New clsLogging(New clsReg().DestPath)
         Logger.NewSession()
         Logger.NewLogEntry(Now, "Application started.")
         Logger = Nothing

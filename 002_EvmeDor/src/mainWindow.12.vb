@@ -7,29 +7,9 @@ Imports System.Windows.Forms
 Partial Friend Class mainWindow
 	Inherits System.Windows.Forms.Form
 
-	Public WithEvents Done As System.Windows.Forms.Button
-	Public WithEvents DaySelectionCbo As System.Windows.Forms.ComboBox
-	Public WithEvents YearCbo As System.Windows.Forms.ComboBox
-	Public WithEvents pbInner As System.Windows.Forms.Panel
-	Public WithEvents Timer2 As System.Windows.Forms.Timer
-	Public WithEvents HourOff1 As Microsoft.VisualBasic.Compatibility.VB6.MaskedTextBoxArray
-	Public WithEvents HourOn1 As Microsoft.VisualBasic.Compatibility.VB6.MaskedTextBoxArray
-	Public WithEvents MinOff1 As Microsoft.VisualBasic.Compatibility.VB6.MaskedTextBoxArray
-	Public WithEvents MinOn1 As Microsoft.VisualBasic.Compatibility.VB6.MaskedTextBoxArray
-	Public WithEvents PatternLabelTxt As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
-	Public WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
-	Public WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
-
-	''' <summary>
-	''' Indexed as (period 0 to 4, column 0 to 7); each entry holds "hour:minute".
-	''' </summary>
-	Dim hourOnMinOn(,) As String
-	Dim hourOffMinOff(,) As String
-
     ''' <summary>
     ''' Builds "hour:minute" strings for five periods (i = 0 to 4) and eight columns (0 to 7), e.g.
-    ''' "07" and "30" give "07:30". Both target arrays are declared without size, so they must be
-    ''' ReDim'd to at least (4, 7) before this runs; otherwise the exception is only logged.
+    ''' "07" and "30" give "07:30" (into hourOnMinOn/hourOffMinOff, mainWindow.2.vb).
     ''' </summary>
     Sub GetTimesFromSp()
         Try

@@ -8,7 +8,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub StatusbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub StatusbarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 
@@ -221,7 +221,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' btnSave reads "Save" while an existing location is being amended and "Add" while a new
         ' one is being added; either state blocks this action.
@@ -232,7 +232,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' A file is opened only when no location edit is pending.
         If txtLocName.ReadOnly = False And btnSave.Text = "Save" Then
             MessageBox.Show("Please save or cancel amending location before continuing.", "EvmeDor GSM", MessageBoxButtons.OK)
@@ -254,11 +254,11 @@ Partial Friend Class mainWindow
         pattern(7).Visible = False
     End Sub
 
-    Private Sub ChangePasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub ChangePasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         FrmPassword.ShowDialog()
     End Sub
 
-    Private Sub AddUserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub AddUserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         FrmAdduser.ShowDialog()
     End Sub
 
@@ -274,7 +274,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' With no current file, saving falls through to Save As so a path is chosen first.
         If currentFile <> "" Then
@@ -284,7 +284,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ' The frame is picked before ShowDialog, which blocks until the help window closes.
         Instruction.setFrameVisible(3)

@@ -12,7 +12,7 @@ Partial Friend Class mainWindow
     ''' DefaultPageSettings. The tab is captured before the dialog opens, so the preview shows the
     ''' tab as it was when the button was clicked, not with the dialog covering it.
     ''' </summary>
-    Private Sub PrintPreviewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub PrintPreviewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 
         AllocDoc1.DefaultPageSettings.Landscape = True
@@ -34,7 +34,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     ''' <summary>
     ''' Uses the same landscape-then-capture order as the preview. The capture happens before

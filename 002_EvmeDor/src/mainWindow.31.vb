@@ -365,7 +365,7 @@ Partial Friend Class mainWindow
     ''' Reads the parent window's modem label, not the sender. InStr returns 0 when "OK" is absent,
     ''' so any response containing "OK" counts as success.
     ''' </summary>
-    Private Sub lblModemRes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub lblModemRes_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If InStr(frmMDIParent.lblModemRes.Text, "OK") > 0 Then
             lblresp.Visible = True
             txtfn.Enabled = True
