@@ -1,0 +1,65 @@
+Imports EvmeDor.My
+
+' The screens that keep the database, through the Jet stand-in, on an empty EvmeDorDB.mdb.
+Public Class DatabaseTests
+    Private Shared Sub AddDevice(form As FrmDevices, name As String)
+        form.btnNew.PerformClick()
+        form.TxtDname.Text = name
+        form.mskDwatts.Text = "6.0"
+        form.mskSwatts.Text = "0.5"
+        form.Btnsave.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub DevicesAddsAndListsADeviceAndRefreshesTheCalculator()
+        OnOwnThread(Sub()
+                        Dim form As New FrmDevices
+                        form.Show()
+                        AddDevice(form, "lamp")
+                        Assert.Equal("LAMP", form.TxtDname.Text)
+                        Assert.Equal("of  {1}", form.lblNoOfrecords.Text)
+                        Assert.Equal({"LAMP"}, MyProject.Forms.FrmCalcKph.cboDevices.Items.Cast(Of DataRowView)().Select(Function(r) r("DeviceName")))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ADeviceNameTakenTwiceIsRefused()
+        OnOwnThread(Sub()
+                        Dim form As New FrmDevices
+                        form.Show()
+                        AddDevice(form, "LAMP")
+                        Assert.Equal({"Device already exists. Please enter a different Device name"}, ClickAnswering(Sub() AddDevice(form, "lamp")))
+                        Assert.Equal("of  {1}", form.lblNoOfrecords.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LocationsSavesANewLocationWithItsPulsas()
+        WithMainMenu(Sub(menu)
+                         Click(menu, "BtnGsmloc")
+                         Dim main = MyProject.Forms.mainWindow
+                         main.btnNew.PerformClick()
+                         main.txtLocName.Text = "Northgate"
+                         main.txtid1.Text = "P1"
+                         main.mskTel1a.Text = "0712345678"
+                         main.btnSave.PerformClick()
+                         Assert.Equal("Northgate", main.txtLocName.Text)
+                         Assert.Equal("P1", main.txtid1.Text)
+                         Assert.True(main.txtLocName.ReadOnly)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ACallIsLoggedAndShownInTheLog()
+        OnOwnThread(Sub()
+                        startTime = Now.AddSeconds(-65)
+                        MyProject.Forms.mainWindow.txtfn.Text = "SUMMER"
+                        telno = "0712345678"
+                        MyProject.Forms.mainWindow.recordlog()
+                        Dim log = MyProject.Forms.FrmLog
+                        log.Show()
+                        Dim row = log.DataGridLog.Rows(0)
+                        Assert.Equal({"Deployment", "SUMMER", "0:1:5", "0712345678"}, {row.Cells(1).Value, row.Cells(3).Value, row.Cells(4).Value, row.Cells(5).Value})
+                    End Sub)
+    End Sub
+End Class
