@@ -8,15 +8,10 @@ Public Class RS232
 
     Public Enum DataParity
         Parity_None = Parity.None
-        Parity_Odd = Parity.Odd
-        Parity_Even = Parity.Even
-        Parity_Mark = Parity.Mark
-        Parity_Space = Parity.Space
     End Enum
 
     Public Enum DataStopBit
         StopBit_1 = StopBits.One
-        StopBit_2 = StopBits.Two
     End Enum
 
     Private ComPort As SerialPort

@@ -77,6 +77,31 @@ Public Class BackupTests
         Assert.True(File.Exists(Copy))
     End Sub
 
+    <Fact>
+    Public Sub ADestinationFolderCanBeChosen()
+        Application.UserAppDataRegistry.SetValue("BackupTime", "11:59:59 PM")
+        Dim chosen = Path.Combine(Root, "chosen")
+        Directory.CreateDirectory(chosen)
+        Dim form As New FrmBackup
+        ' The folder dialog is closed by a timer of its own; the first one does not tick while it waits.
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    closer.Stop()
+                                    Application.OpenForms(Application.OpenForms.Count - 1).Close()
+                                End Sub
+        RunUntil(Sub() Application.Run(form),
+                 Function()
+                     form.dlgDestBrowse.SelectedPath = chosen
+                     closer.Start()
+                     form.bBrowseDirs.PerformClick()
+                     Return True
+                 End Function)
+        Dim expected = chosen & "\" & Today & "\EvmeDorDB.mdb"
+        Assert.Equal(expected, form.tbDest.Text)
+        Assert.Equal(expected, Application.UserAppDataRegistry.GetValue("DestPath"))
+        Assert.Contains("Destination path changed.", Log)
+    End Sub
+
     ' Under Mono a change of ShowInTaskbar makes the form raise Load again, which shows it anew, so
     ' only the menu's own answer to Hide is checked here.
     <Fact>
