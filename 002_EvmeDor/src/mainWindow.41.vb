@@ -6,27 +6,37 @@ Partial Friend Class mainWindow
 #Region "Log and Pulsa details"
 
     ''' <summary>
+    ''' Runs one statement with its ? parameters in order; a failure is recorded under what and
+    ''' gives False.
+    ''' </summary>
+    Private Function RunSql(ByVal what As String, ByVal sql As String, ByVal ParamArray values() As Object) As Boolean
+        Dim con As New OleDbConnection(connection_String)
+        Try
+            con.Open()
+            Dim cmd As New OleDbCommand(sql, con)
+            For i As Integer = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cmd.ExecuteNonQuery()
+            Return True
+        Catch ex As Exception
+            Recordbug(what, ex.Message)
+            Return False
+        Finally
+            con.Close()
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Adds one row to the log table that FrmLog shows. DateAndTime starts with the short date, so
     ''' FrmLog's LIKE date search matches it; Duration is h:m:s like lblTimer, counted from
     ''' startTime.
     ''' </summary>
     Private Sub WriteLog(ByVal logType As String, ByVal fileName As String, ByVal telNo As String)
-        Dim con As New OleDbConnection(connection_String)
         Dim span As TimeSpan = Now.Subtract(startTime)
-        Try
-            con.Open()
-            Dim cmd As New OleDbCommand("INSERT INTO log(Type,DateAndTime,FileName,Duration,TelephoneNumber) values(?,?,?,?,?)", con)
-            cmd.Parameters.AddWithValue("@Type", logType)
-            cmd.Parameters.AddWithValue("@DateAndTime", Now.ToShortDateString() & " " & Now.ToLongTimeString())
-            cmd.Parameters.AddWithValue("@FileName", fileName & "")
-            cmd.Parameters.AddWithValue("@Duration", span.Hours & ":" & span.Minutes & ":" & span.Seconds)
-            cmd.Parameters.AddWithValue("@TelephoneNumber", telNo & "")
-            cmd.ExecuteNonQuery()
-        Catch ex As Exception
-            Recordbug("Log", ex.Message)
-        Finally
-            con.Close()
-        End Try
+        RunSql("Log", "INSERT INTO log(Type,DateAndTime,FileName,Duration,TelephoneNumber) values(?,?,?,?,?)",
+               logType, Now.ToShortDateString() & " " & Now.ToLongTimeString(), fileName & "",
+               span.Hours & ":" & span.Minutes & ":" & span.Seconds, telNo & "")
     End Sub
 
     ''' <summary>
@@ -141,20 +151,7 @@ Partial Friend Class mainWindow
             vals.Add(CInt(lblloc.Text))
         End If
 
-        Dim con As New OleDbConnection(connection_String)
-        Try
-            con.Open()
-            Dim cmd As New OleDbCommand(sql, con)
-            For i As Integer = 0 To vals.Count - 1
-                cmd.Parameters.AddWithValue("@p" & i, vals(i))
-            Next
-            cmd.ExecuteNonQuery()
-        Catch ex As Exception
-            Recordbug("Save location", ex.Message)
-            Exit Sub
-        Finally
-            con.Close()
-        End Try
+        If Not RunSql("Save location", sql, vals.ToArray()) Then Exit Sub
 
         ' A new location is numbered last, so the list moves to the last record.
         If WasASearch = True Then
