@@ -52,8 +52,8 @@ Public Class DatabaseTests
     <Fact>
     Public Sub ACallIsLoggedAndShownInTheLog()
         OnOwnThread(Sub()
-                        startTime = Now.AddSeconds(-65)
                         MyProject.Forms.mainWindow.txtfn.Text = "SUMMER"
+                        startTime = Now.AddSeconds(-65)
                         telno = "0712345678"
                         MyProject.Forms.mainWindow.recordlog()
                         Dim log = MyProject.Forms.FrmLog
