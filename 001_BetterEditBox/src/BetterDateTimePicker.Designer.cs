@@ -335,6 +335,7 @@ namespace BetterEditBox
 					strValue = dtpDate.Value;
 				}
 				txtDate.ForeColor = System.Drawing.Color.Black;
+				ValidInput = true;
 			}
 			catch (Exception ex)
 			{

@@ -56,6 +56,20 @@ namespace BetterEditBox.Tests
 		}
 
 		[Fact]
+		public void TheDateItAlreadyHoldsTypedAfterAnInvalidOneIsValidAgain()
+		{
+			var picker = NewPicker(out var box, out _);
+			box.Text = "04/03/2006";
+			Leave(box);
+			box.Text = "31/02/2006";
+			Leave(box);
+			box.Text = "04/03/2006";
+			Leave(box);
+			Assert.Equal(Color.Black, box.ForeColor);
+			Assert.True(picker.isValid);
+		}
+
+		[Fact]
 		public void ClearEmptiesTheBoxAndLeavingItEmptyKeepsItUnset()
 		{
 			var picker = NewPicker(out var box, out _);

@@ -287,6 +287,8 @@ Public Class FrmBackup
 
             MessageBox.Show("Backup for " & Now.ToShortDateString & " completed at " & Now.ToShortTimeString & ".", _
             Application.ProductName & " - Backup Completed!", MessageBoxButtons.OK)
+        Else
+            timBackupTimer.Start()
         End If
     End Sub
 #End Region

@@ -46,7 +46,9 @@ Public Class BackupTests
     End Sub
 
     <Fact>
-    Public Sub StartsAndCopiesTheSourceIntoTodaysFolderWithTheNoticeAndALogLine()
+    Public Sub StartedBeforeTheBackupTimeCopiesTheSourceIntoTodaysFolderAtThatTimeWithTheNoticeAndALogLine()
+        Dim backupTime = Now.AddSeconds(3)
+        Application.UserAppDataRegistry.SetValue("BackupTime", backupTime.ToLongTimeString)
         Dim noticeSeen = False
         RunUntil(AddressOf Startup.Main,
                  Function()
@@ -56,6 +58,7 @@ Public Class BackupTests
         Assert.Contains("Application started.", Log)
         Assert.True(noticeSeen)
         Assert.Equal(File.ReadAllBytes(Source), File.ReadAllBytes(Copy))
+        Assert.True(File.GetLastWriteTime(Copy) >= backupTime.AddSeconds(-1))
     End Sub
 
     <Fact>
