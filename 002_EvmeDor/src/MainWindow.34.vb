@@ -693,7 +693,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub mskTel1v_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub mskTel1v_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles mskTel1v.KeyPress
 
         ' Marking the Tab key as handled stops the control from processing it. Focus is then moved
         ' to mskTel1a directly.

@@ -636,7 +636,7 @@ Partial Friend Class mainWindow
             RefreshDatabase(thecurrencymanager.Position)
         End Try
     End Sub
-    Private Sub mskTel1a_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel1a_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel1a.Leave
 
         ' This function checks whether the numbers have been duplicated
 

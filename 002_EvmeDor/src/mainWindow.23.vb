@@ -49,7 +49,7 @@ Partial Friend Class mainWindow
     ''' Slot 1's check box, query button and download button can be used only while a number is
     ''' entered. SPic1 is shown when that number matches the search text.
     ''' </summary>
-    Private Sub mskTel1a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel1a_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel1a.TextChanged
         If mskTel1a.Text <> "" Then
             ChkFoneN1.Enabled = True
             btnIntero1.Enabled = True
@@ -78,7 +78,7 @@ Partial Friend Class mainWindow
     ''' clash. Only one pair is highlighted and one warning shown per leave, even if the number
     ''' appears in several boxes.
     ''' </summary>
-    Private Sub mskTel2_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel2.Leave
 
         ' Clearing first removes the highlight from any earlier clash. When this handler finishes,
         ' only the pair just found, if any, is yellow.
@@ -193,7 +193,7 @@ Partial Friend Class mainWindow
     ''' Slot 2 follows the same rule as slot 1. Its controls are enabled only while mskTel2 holds a
     ''' number, and SPic2 marks an exact match with the search text.
     ''' </summary>
-    Private Sub mskTel2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel2.TextChanged
         If mskTel2.Text <> "" Then
             ChkFoneN2.Enabled = True
             btnIntero2.Enabled = True
@@ -220,7 +220,7 @@ Partial Friend Class mainWindow
     ''' starting with mskTel2, and stops at the first clash. A number typed into both mskTel2 and
     ''' mskTel3 is therefore flagged from whichever of the two boxes the user leaves.
     ''' </summary>
-    Private Sub mskTel3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel3.Leave
 
         ' Removes earlier highlights so only the clash found now is shown.
         clearTelTxbk()
@@ -329,7 +329,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Slot 3 follows the same enable and match-marker rule as slots 1 and 2.
     ''' </summary>
-    Private Sub mskTel3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel3.TextChanged
         If mskTel3.Text <> "" Then
             ChkFoneN3.Enabled = True
             btnIntero3.Enabled = True

@@ -2,12 +2,11 @@ Partial Friend Class mainWindow
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This has no Handles clause, so it runs only for events it is attached to with AddHandler. It
-    ''' checks mskTel4 against each other number field in a fixed order and stops at the first
+    ''' Checks mskTel4 against each other number field in a fixed order and stops at the first
     ''' match. Only that one pair is highlighted and reported. If mskTel4 equals both mskTel2 and
     ''' mskTel7, only mskTel2 turns yellow.
     ''' </summary>
-    Private Sub mskTel4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel4.Leave
         ' This runs on every leave, before any comparison, including when the field is blank. Any
         ' yellow set further down in this same call is set after it.
         Call clearTelTxbk()
@@ -122,10 +121,10 @@ Partial Friend Class mainWindow
         End If
     End Sub
     ''' <summary>
-    ''' This has no Handles clause either. It is driven only by edits to mskTel4, so changing
+    ''' It is driven only by edits to mskTel4, so changing
     ''' TxtSearchAll alone does not show or hide SPic4.
     ''' </summary>
-    Private Sub mskTel4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel4.TextChanged
         ' Any non-empty text, even a partial number, enables the slot's check box and both
         ' buttons.
         If mskTel4.Text <> "" Then
@@ -147,7 +146,7 @@ Partial Friend Class mainWindow
     ''' mskTel4v come before mskTel3 and mskTel3v. If mskTel5 equals both mskTel3 and mskTel4,
     ''' mskTel4 is the one highlighted.
     ''' </summary>
-    Private Sub mskTel5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel5.Leave
         Call clearTelTxbk()
         ' Blank input is exempt from the duplicate rule, just as for mskTel4.
         If mskTel5.Text = "" Then
@@ -254,7 +253,7 @@ Partial Friend Class mainWindow
     ''' It mirrors mskTel4_TextChanged for slot 5. A non-empty value enables ChkFoneN5, btnIntero5
     ''' and btnDwload5, and the search mark needs an exact match with TxtSearchAll.
     ''' </summary>
-    Private Sub mskTel5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel5.TextChanged
         If mskTel5.Text <> "" Then
             ChkFoneN5.Enabled = True
             btnIntero5.Enabled = True
@@ -274,7 +273,7 @@ Partial Friend Class mainWindow
     ''' It uses the same scheme for mskTel6, with checks in numeric order, skipping mskTel6 itself.
     ''' Only the first matching field in this order is highlighted and named by the warning.
     ''' </summary>
-    Private Sub mskTel6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel6.Leave
         Call clearTelTxbk()
         ' An empty mskTel6 is never compared, so clearing a clashing number is another way past
         ' the warning.

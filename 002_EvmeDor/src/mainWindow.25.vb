@@ -1,7 +1,7 @@
 Partial Friend Class mainWindow
     Inherits System.Windows.Forms.Form
 
-    Private Sub mskTel6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel6.TextChanged
         ' Any non-empty text enables the line's checkbox, query and download buttons. There is
         ' no format or length check here.
         If mskTel6.Text <> "" Then
@@ -27,7 +27,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub mskTel7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel7.Leave
         ' This runs before any comparison, so each Leave starts from whatever state
         ' clearTelTxbk restores rather than from the pair marked last time.
         Call clearTelTxbk()
@@ -154,7 +154,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub mskTel7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel7.TextChanged
         If mskTel7.Text <> "" Then
 
             ChkFoneN7.Enabled = True
@@ -177,7 +177,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub mskTel8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel8.Leave
         ' This runs before any comparison, so each Leave starts from whatever state
         ' clearTelTxbk restores rather than from the pair marked last time.
         Call clearTelTxbk()
@@ -304,7 +304,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub mskTel8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel8.TextChanged
         If mskTel8.Text <> "" Then
             ChkFoneN8.Enabled = True
             btnIntero8.Enabled = True

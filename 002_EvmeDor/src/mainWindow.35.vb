@@ -3,10 +3,9 @@ Partial Friend Class mainWindow
 
     ''' <summary>
     ''' Runs when the user leaves mskTel1v. It compares that field's text with mskTel1a, mskTel2 to
-    ''' mskTel8 and mskTel2v to mskTel8v. There is no Handles clause, so it runs only if it is
-    ''' attached with AddHandler.
+    ''' mskTel8 and mskTel2v to mskTel8v.
     ''' </summary>
-    Private Sub mskTel1v_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel1v_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel1v.Leave
         'checks for duplicate numbers in locations
         Call clearTelTxbk()
         ' An empty field skips every check, so blank locations are never reported as duplicates of
@@ -150,10 +149,9 @@ Partial Friend Class mainWindow
     End Sub
 
     ''' <summary>
-    ''' Runs on every change to mskTel1v, so the icon follows each keystroke. There is no Handles
-    ''' clause, so it runs only if it is attached with AddHandler.
+    ''' Runs on every change to mskTel1v, so the icon follows each keystroke.
     ''' </summary>
-    Private Sub mskTel1v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel1v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel1v.TextChanged
         'This checks at run time for the duplication and displays the SMICON if found,
         If mskTel1v.Text = "" Then
             ' An empty field always hides the icon, even when the search box is also empty,
@@ -179,10 +177,9 @@ Partial Friend Class mainWindow
 
     ''' <summary>
     ''' This is the same duplicate check as for mskTel1v, applied to mskTel2v. Its list includes
-    ''' mskTel1v and mskTel1a and leaves out only mskTel2v itself. There is no Handles clause, so it
-    ''' runs only if it is attached with AddHandler.
+    ''' mskTel1v and mskTel1a and leaves out only mskTel2v itself.
     ''' </summary>
-    Private Sub mskTel2v_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel2v_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel2v.Leave
         'checks for duplicate numbers in locations
 
         Call clearTelTxbk()
@@ -321,10 +318,9 @@ Partial Friend Class mainWindow
     End Sub
 
     ''' <summary>
-    ''' Same icon logic as for mskTel1v, applied to mskTel2v and SPic2v. It runs on every change and
-    ''' only if it is attached with AddHandler.
+    ''' Same icon logic as for mskTel1v, applied to mskTel2v and SPic2v. It runs on every change.
     ''' </summary>
-    Private Sub mskTel2v_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel2v_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel2v.TextChanged
         'This checks at run time for the duplication and displays the SMICON if found,
         If mskTel2v.Text = "" Then
             ' An empty field always hides SPic2v, even when the search box is also empty.
@@ -348,9 +344,9 @@ Partial Friend Class mainWindow
 
     ''' <summary>
     ''' This is the same duplicate check, applied to mskTel3v. Its list leaves out only mskTel3v
-    ''' itself. There is no Handles clause, so it runs only if it is attached with AddHandler.
+    ''' itself.
     ''' </summary>
-    Private Sub mskTel3v_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel3v_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel3v.Leave
         'checks for duplicate numbers in locations
 
         Call clearTelTxbk()

@@ -13,7 +13,7 @@ Partial Friend Class mainWindow
     ''' Shows SPic3v when mskTel3v holds exactly the search text and hides it otherwise. Runs on
     ''' every text change, including text set from code as well as typing.
     ''' </summary>
-    Private Sub mskTel3v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel3v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel3v.TextChanged
         ' A blank field never counts as a match, even when the search box is also blank.
         If Not mskTel3v.Text = "" Then
             If mskTel3v.Text = TxtSearchAll.Text Then
@@ -37,7 +37,7 @@ Partial Friend Class mainWindow
     ''' clash, both fields are highlighted, the user is warned and focus goes back, so the user
     ''' cannot move on with a duplicate.
     ''' </summary>
-    Private Sub mskTel4v_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel4v_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel4v.Leave
         ' Runs before any check, so the result of an earlier Leave is not carried into this one.
         clearTelTxbk()
         ' A blank field is never checked, so any number of empty fields may sit side by side
@@ -170,7 +170,7 @@ Partial Friend Class mainWindow
     ''' Same marker rule as mskTel3v: the icon is shown only while mskTel4v is non-blank and exactly
     ''' equals the search text.
     ''' </summary>
-    Private Sub mskTel4v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel4v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel4v.TextChanged
         If Not mskTel4v.Text = "" Then
             If mskTel4v.Text = TxtSearchAll.Text Then
                 SPic4v.Visible = True
@@ -189,7 +189,7 @@ Partial Friend Class mainWindow
     ''' Same duplicate rule as mskTel4v_Leave, applied to mskTel5v. Two fields holding the same
     ''' number are caught from whichever side is left.
     ''' </summary>
-    Private Sub mskTel5v_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel5v_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel5v.Leave
         clearTelTxbk()
         If Not mskTel5v.Text = "" Then
             If mskTel5v.Text = mskTel1a.Text Then
@@ -313,7 +313,7 @@ Partial Friend Class mainWindow
     ''' Shows SPic5v only while mskTel5v is non-blank and exactly equals the search text. The
     ''' comparison is on the full Text, so a partial match does not count.
     ''' </summary>
-    Private Sub mskTel5v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel5v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel5v.TextChanged
         If Not mskTel5v.Text = "" Then
             If mskTel5v.Text = TxtSearchAll.Text Then
                 SPic5v.Visible = True

@@ -8,10 +8,9 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Checks this voice/text number against every other number field when focus leaves it. The
     ''' field is never compared with itself, because that comparison would always match; a copy of
-    ''' this handler made for another field must drop that field from its own list. With no Handles
-    ''' clause, it runs only when attached to the Leave event with AddHandler.
+    ''' this handler made for another field must drop that field from its own list.
     ''' </summary>
-    Private Sub mskTel6v_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel6v_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel6v.Leave
         Call clearTelTxbk()
         ' An empty field is not checked at all, so any number of blank fields may coexist. A
         ' non-blank number is compared only by exact Text equality, with no trimming or
@@ -159,7 +158,7 @@ Partial Friend Class mainWindow
     ''' field never shows the marker, even when the search box is also empty, because the blank case
     ''' is handled first.
     ''' </summary>
-    Private Sub mskTel6v_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel6v_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel6v.TextChanged
         If mskTel6v.Text <> "" Then
             If mskTel6v.Text = Me.TxtSearchAll.Text Then
                 SPic6v.Visible = True
@@ -181,7 +180,7 @@ Partial Friend Class mainWindow
     ''' Clashes with mskTel1a and mskTel1v are found only after mskTel2 to mskTel7 have been
     ''' compared, which changes which partner is highlighted when several match.
     ''' </summary>
-    Private Sub mskTel7v_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel7v_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel7v.Leave
         Call clearTelTxbk()
         ' Blank input skips all checks, as in the other handlers.
         If mskTel7v.Text <> "" Then
@@ -318,7 +317,7 @@ Partial Friend Class mainWindow
     ''' Same marker logic as mskTel6v_TextChanged, using SPic7v. The message repeats on each change
     ''' that makes the text match the search text while Panelstatus is visible.
     ''' </summary>
-    Private Sub mskTel7v_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel7v_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel7v.TextChanged
         If mskTel7v.Text <> "" Then
             If mskTel7v.Text = Me.TxtSearchAll.Text Then
                 SPic7v.Visible = True
@@ -339,7 +338,7 @@ Partial Friend Class mainWindow
     ''' if mskTel8 and an earlier field both hold this number, the earlier field is the one
     ''' highlighted.
     ''' </summary>
-    Private Sub mskTel8v_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub mskTel8v_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles mskTel8v.Leave
         Call clearTelTxbk()
         ' Blank input skips all checks, so several empty fields never count as duplicates.
         If mskTel8v.Text <> "" Then

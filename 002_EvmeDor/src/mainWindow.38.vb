@@ -17,7 +17,7 @@ Partial Friend Class mainWindow
     ''' Panelstatus is visible, the GSM hint appears each time an edit makes the box equal the
     ''' search text.
     ''' </summary>
-    Private Sub mskTel8v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mskTel8v_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mskTel8v.TextChanged
         If mskTel8v.Text <> "" Then
             If mskTel8v.Text = TxtSearchAll.Text Then
                 SPic8v.Visible = True
@@ -67,7 +67,7 @@ Partial Friend Class mainWindow
     ''' Both documents are set to portrait, but only Printlocdoc is printed. Cancelling the dialog
     ''' prints nothing.
     ''' </summary>
-    Private Sub btnPrintloc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnPrintloc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintloc.Click
         AllocDoc1.DefaultPageSettings.Landscape = False
         Printlocdoc.DefaultPageSettings.Landscape = False
         Try
@@ -107,7 +107,7 @@ Partial Friend Class mainWindow
     ''' 100, the column headings land at 400, unit 1 at 440, unit 8 at 720 and the "Date:" labels at
     ''' 900.
     ''' </summary>
-    Private Sub Printlocdoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub Printlocdoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles Printlocdoc.PrintPage
         Dim fprint As New Font("Arial", 16, FontStyle.Bold)
 
         Dim SpacingSmall As Single = 40
@@ -241,10 +241,10 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub mskTel1v_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub mskTel1v_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles mskTel1v.MaskInputRejected
     End Sub
 
-    Private Sub btnMainloc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMainloc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMainloc.Click
 
         ' An editable location name with btnSave reading "Save" or "Add" means an amend or an add
         ' is in progress, so leaving is refused. Any other button text falls through and the form
@@ -277,11 +277,11 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub mskTel1a_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub mskTel1a_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles mskTel1a.MaskInputRejected
 
     End Sub
 
-    Private Sub mskCTelno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub mskCTelno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles mskCTelno.KeyDown
 
         If e.KeyCode = Keys.Tab Then
             MessageBox.Show("g")
@@ -289,7 +289,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub mskCTelno_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub mskCTelno_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles mskCTelno.MaskInputRejected
 
     End Sub
 
@@ -338,7 +338,7 @@ Partial Friend Class mainWindow
     ''' Only that pair turns yellow and is reported, and focus returns to txtid1. Any further
     ''' duplicate shows up on a later leave.
     ''' </summary>
-    Private Sub txtid1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid1.Leave
 
         ' Runs before any check, so it happens on every leave, including when the box is empty.
         cleartxtid()
@@ -409,7 +409,7 @@ Partial Friend Class mainWindow
     ''' Shows unit 1's search marker only when the search box is non-empty and exactly equal to
     ''' txtid1. With an empty search box the marker is hidden even if txtid1 is empty too.
     ''' </summary>
-    Private Sub txtid1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid1.TextChanged
 
         If TxtSearchAll.Text <> "" Then
             If txtid1.Text = TxtSearchAll.Text Then
@@ -430,7 +430,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Same check as txtid1_Leave, for unit 2 against the other seven units.
     ''' </summary>
-    Private Sub txtid2_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid2.Leave
 
         cleartxtid()
 
@@ -495,7 +495,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Same marker rule as txtid1_TextChanged, for unit 2.
     ''' </summary>
-    Private Sub txtid2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid2.TextChanged
 
         If TxtSearchAll.Text <> "" Then
             If txtid2.Text = TxtSearchAll.Text Then
@@ -515,7 +515,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Same check as txtid1_Leave, for unit 3 against the other seven units.
     ''' </summary>
-    Private Sub txtid3_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid3.Leave
         cleartxtid()
 
         If txtid3.Text <> "" Then
@@ -579,7 +579,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Same marker rule as txtid1_TextChanged, for unit 3.
     ''' </summary>
-    Private Sub txtid3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid3.TextChanged
 
         If TxtSearchAll.Text <> "" Then
             If txtid3.Text = TxtSearchAll.Text Then

@@ -3,7 +3,7 @@ Option Explicit On
 Partial Friend Class mainWindow
     Inherits System.Windows.Forms.Form
 
-    Private Sub txtid4_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid4.Leave
         Call cleartxtid()
         ' The empty check comes first so a blank box is never reported as a duplicate. Because
         ' txtid4 is non-empty past this point, an empty neighbour can never equal it either.
@@ -74,7 +74,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' This refreshes only SPic4i, and only when the text of txtid4 changes.
     ''' </summary>
-    Private Sub txtid4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid4.TextChanged
         ' Without this guard, an empty box would match an empty search field and show its marker.
         ' While the search is "", every marker stays hidden. For example, a search of "1007" shows
         ' SPic4i only while txtid4 reads exactly "1007".
@@ -89,7 +89,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub txtid5_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid5.Leave
         Call cleartxtid()
         ' This follows the same rule as the txtid4 check: blank values are skipped, and only the
         ' first clashing box in txtid1 to txtid8 order is highlighted with txtid5.
@@ -149,7 +149,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub txtid5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid5.TextChanged
         ' This is the same marker rule for txtid5 and SPic5i: an empty search always hides the
         ' marker.
         If Not (TxtSearchAll.Text = "") Then
@@ -163,7 +163,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub txtid6_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid6_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid6.Leave
         Call cleartxtid()
         ' This follows the same rule for txtid6: a blank value is never a duplicate, and only the
         ' first clash is shown.
@@ -223,7 +223,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub txtid6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid6.TextChanged
         ' This is the same marker rule for txtid6 and SPic6i: an empty search always hides the
         ' marker.
         If Not (TxtSearchAll.Text = "") Then
@@ -237,7 +237,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub txtid7_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid7.Leave
         Call cleartxtid()
         ' This follows the same rule for txtid7: a blank value is never a duplicate, and only the
         ' first clash is shown.
@@ -296,7 +296,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub txtid7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid7.TextChanged
         ' This is the same marker rule for txtid7 and SPic7i: an empty search always hides the
         ' marker.
         If Not (TxtSearchAll.Text = "") Then
@@ -310,7 +310,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub txtid8_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid8_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid8.Leave
         Call cleartxtid()
         ' This follows the same rule for txtid8: a blank value is never a duplicate, and only the
         ' first clash is shown.
@@ -370,7 +370,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub txtid8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtid8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtid8.TextChanged
         ' This is the same marker rule for txtid8 and SPic8i: an empty search always hides the
         ' marker.
         If Not (TxtSearchAll.Text = "") Then
