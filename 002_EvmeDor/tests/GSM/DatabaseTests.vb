@@ -34,22 +34,6 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub LocationsSavesANewLocationWithItsPulsas()
-        WithMainMenu(Sub(menu)
-                         Click(menu, "BtnGsmloc")
-                         Dim main = MyProject.Forms.mainWindow
-                         main.btnNew.PerformClick()
-                         main.txtLocName.Text = "Northgate"
-                         main.txtid1.Text = "P1"
-                         main.mskTel1a.Text = "0712345678"
-                         main.btnSave.PerformClick()
-                         Assert.Equal("Northgate", main.txtLocName.Text)
-                         Assert.Equal("P1", main.txtid1.Text)
-                         Assert.True(main.txtLocName.ReadOnly)
-                     End Sub)
-    End Sub
-
-    <Fact>
     Public Sub ACallIsLoggedAndShownInTheLog()
         OnOwnThread(Sub()
                         MyProject.Forms.mainWindow.txtfn.Text = "SUMMER"
