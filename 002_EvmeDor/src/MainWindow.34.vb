@@ -538,7 +538,7 @@ Partial Friend Class mainWindow
         Timermenu.Enabled = False
         FrmMenu.ShowDialog()
     End Sub
-    Private Sub btnDmenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDmenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDmenu.Click
         ' Hide keeps this instance and its field values alive while the main menu is open.
         Me.Hide()
         OpenMainMenu()

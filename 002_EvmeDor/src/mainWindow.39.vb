@@ -406,7 +406,7 @@ Partial Friend Class mainWindow
     ''' This does exactly what BtnMainSim_Click does; both leave the form in the same state before
     ''' returning to the main menu.
     ''' </summary>
-    Private Sub btnMainCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMainCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMainCal.Click
         Panel14.Visible = True
         Panelsentto.Visible = True
         GroupBox7.Visible = True
@@ -422,7 +422,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub BtnSP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnSP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSP.Click
         My.Forms.frmMDIParent.disableSaveMenus()
 
         ' After this reset, only the definition page keeps a caption.
