@@ -537,6 +537,18 @@ Partial Friend Class mainWindow
         PatternLabelTxt(Index).SelectionLength = PatternLabelTxt(Index).Text.Length
     End Sub
 
+    Private Sub ClearSelectionCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClearSelectionCbt.Click
+        clearAllSelections()
+    End Sub
+
+    Private Sub ClearAllocationCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClearAllocationCbt.Click
+        ' initialiseArrays keeps the allocations in the backup that UndoCalendar copies back.
+        initialiseArrays()
+        clearAllSelections()
+        frmMDIParent.UndoToolStripMenuItem.Enabled = True
+        ClearAllocationCbt.Enabled = False
+    End Sub
+
     Private Sub ResetCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ResetCbt.Click
         resetSelectedCells()
         ' The displayed year is redrawn after the reset, and the selection is dropped last.
