@@ -83,7 +83,7 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
         ''' <summary>As VB6 Load: a new member like the lowest-indexed one, on the same parent, hidden until shown.</summary>
         Public Sub Load(Index As Short)
             Dim src = Items.Values.First()
-            Dim l As New Label With {.AutoSize = src.AutoSize, .Size = src.Size, .Location = src.Location,
+            Dim l As New Label With {.Name = src.Name, .AutoSize = src.AutoSize, .Size = src.Size, .Location = src.Location,
                 .Font = src.Font, .ForeColor = src.ForeColor, .BackColor = src.BackColor, .TextAlign = src.TextAlign,
                 .BorderStyle = src.BorderStyle, .FlatStyle = src.FlatStyle, .Cursor = src.Cursor,
                 .RightToLeft = src.RightToLeft, .UseCompatibleTextRendering = src.UseCompatibleTextRendering,
