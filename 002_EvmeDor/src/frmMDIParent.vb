@@ -136,7 +136,7 @@ Public Class frmMDIParent
     End Sub
 
     Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
-        mainWindow.NewToolStripButton_Click(sender, e)
+        mainWindow.NewCalendar()
     End Sub
 
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
@@ -148,7 +148,7 @@ Public Class frmMDIParent
     End Sub
 
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
-        mainWindow.PrintToolStripButton_Click(sender, e)
+        mainWindow.PrintPage()
     End Sub
 
     Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
