@@ -316,9 +316,9 @@ Partial Module CodeModule
             all_Years(i) = mainWindow.YearCbo.Items.Item(i).ToString
         Next i
 
-        ' The first item is read from characters 4-5 and the other three from characters 3-5.
+        ' Each item is read from characters 3-5: "26" from "2026", "027" from " 2027".
         ' CShort throws on text that is not a number.
-        selected_Year(0) = CInt(CShort(Mid(all_Years(0), 4, 2)))
+        selected_Year(0) = CInt(CShort(Mid(all_Years(0), 3, 3)))
         selected_Year(1) = CInt(CShort(Mid(all_Years(1), 3, 3)))
         selected_Year(2) = CInt(CShort(Mid(all_Years(2), 3, 3)))
         selected_Year(3) = CInt(CShort(Mid(all_Years(3), 3, 3)))

@@ -101,7 +101,7 @@ Partial Class FrmDevices
         Me.mskSwatts.ReadOnly = True
         Me.mskSwatts.Size = New System.Drawing.Size(39, 20)
         Me.mskSwatts.TabIndex = 9
-        Me.mskSwatts.TextMaskFormat = System.Windows.Forms.MaskFormat.ExcludePromptAndLiterals
+        Me.mskSwatts.TextMaskFormat = System.Windows.Forms.MaskFormat.IncludeLiterals
         '
         'Label3
         '
@@ -123,7 +123,7 @@ Partial Class FrmDevices
         Me.mskDwatts.ReadOnly = True
         Me.mskDwatts.Size = New System.Drawing.Size(39, 20)
         Me.mskDwatts.TabIndex = 6
-        Me.mskDwatts.TextMaskFormat = System.Windows.Forms.MaskFormat.ExcludePromptAndLiterals
+        Me.mskDwatts.TextMaskFormat = System.Windows.Forms.MaskFormat.IncludeLiterals
         '
         'btnNew
         '

@@ -683,7 +683,7 @@ Partial Friend Class mainWindow
     End Sub
 
 
-    Private Sub btnpower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnpower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnpower.Click
 
 
         ' A new calculator is built on every click, so no state carries over between clicks.
