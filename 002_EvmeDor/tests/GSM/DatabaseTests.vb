@@ -11,14 +11,22 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub DevicesAddsAndListsADeviceAndRefreshesTheCalculator()
+    Public Sub DevicesAddsAmendsAndDeletesADeviceAndRefreshesTheCalculator()
         OnOwnThread(Sub()
                         Dim form As New FrmDevices
                         form.Show()
+                        Dim listed = Function() MyProject.Forms.FrmCalcKph.cboDevices.Items.Cast(Of DataRowView)().Select(Function(r) r("DeviceName") & " " & r("Watts") & " " & r("Swatts"))
                         AddDevice(form, "lamp")
                         Assert.Equal("LAMP", form.TxtDname.Text)
                         Assert.Equal("of  {1}", form.lblNoOfrecords.Text)
-                        Assert.Equal({"LAMP"}, MyProject.Forms.FrmCalcKph.cboDevices.Items.Cast(Of DataRowView)().Select(Function(r) r("DeviceName")))
+                        Assert.Equal({"LAMP 6.0 0.5"}, listed())
+                        form.BtnAmend.PerformClick()
+                        form.mskDwatts.Text = "8.0"
+                        form.Btnsave.PerformClick()
+                        Assert.Equal({"LAMP 8.0 0.5"}, listed())
+                        ClickAnswering(Sub() form.Btndelete.PerformClick())
+                        Assert.Empty(listed())
+                        Assert.Equal("of  {0}", form.lblNoOfrecords.Text)
                     End Sub)
     End Sub
 
