@@ -136,7 +136,7 @@ Public Class frmMDIParent
     End Sub
 
     Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
-        mainWindow.NewCalendar()
+        mainWindow.NewToolStripButton_Click(sender, e)
     End Sub
 
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click

@@ -229,6 +229,8 @@ Partial Friend Class mainWindow
             MessageBox.Show("Please save or cancel amending location before continuing.", "EvmeDor GSM", MessageBoxButtons.OK)
         ElseIf txtLocName.ReadOnly = False And btnSave.Text = "Add" Then
             MessageBox.Show("Please add or cancel adding loaction before continuing.", "EvmeDor GSM", MessageBoxButtons.OK)
+        Else
+            NewCalendar()
         End If
     End Sub
 
