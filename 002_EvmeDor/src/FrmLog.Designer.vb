@@ -449,9 +449,9 @@ Partial Class FrmLog
         Me.PickDate.CausesValidation = False
         Me.PickDate.Cursor = System.Windows.Forms.Cursors.Default
         Me.PickDate.CustomFormat = ""
-        Me.PickDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.PickDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.PickDate.Location = New System.Drawing.Point(48, 84)
-        Me.PickDate.MaxDate = New Date(2020, 12, 31, 0, 0, 0, 0)
+        Me.PickDate.MaxDate = New Date(9020, 12, 31, 0, 0, 0, 0)
         Me.PickDate.MinDate = New Date(2007, 1, 1, 0, 0, 0, 0)
         Me.PickDate.Name = "PickDate"
         Me.PickDate.RightToLeftLayout = True
