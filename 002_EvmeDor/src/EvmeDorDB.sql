@@ -1,6 +1,9 @@
--- Schema of EvmeDorDB.mdb, the program's database, as SQLite (see stubs/OleDb). No rows.
+-- Schema of EvmeDorDB.mdb, the program's database, as SQLite (see stubs/OleDb). One row: the master user.
 CREATE TABLE Modem (ModemId TEXT PRIMARY KEY, ModemName TEXT, CommPort TEXT, DailPrefix TEXT);
 CREATE TABLE Users (UserName TEXT, Password TEXT, Status TEXT);
+-- FrmAdduser and FrmMenu.userlogin update and read this row and nothing creates it; the password is
+-- the value Admin.Button1_Click writes (no code reads it). Status 'No': no login at start.
+INSERT INTO Users VALUES ('masteruser', 'masterpwd', 'No');
 CREATE TABLE Device (DeviceName TEXT PRIMARY KEY, Watts TEXT, Swatts TEXT);
 CREATE TABLE log (ID INTEGER PRIMARY KEY AUTOINCREMENT, Type TEXT, DateAndTime TEXT, FileName TEXT, Duration TEXT, TelephoneNumber TEXT);
 CREATE TABLE locations (LocationNo INTEGER PRIMARY KEY AUTOINCREMENT, LocationName TEXT, LocationAddress TEXT, LocationContactName TEXT, LocationContactNo TEXT,

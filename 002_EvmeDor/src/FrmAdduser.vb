@@ -56,8 +56,8 @@ Public Class FrmAdduser
                 cmd = New OleDbCommand()
                 cmd.CommandText = "UPDATE Users SET Status='Yes' WHERE UserName= ? ;  "
                 ' OLE DB binds ? placeholders by position, so the name "@UserName" is not
-                ' used. The value sent is the user name with one trailing space added.
-                cmd.Parameters.AddWithValue("@UserName", user & " ")
+                ' used.
+                cmd.Parameters.AddWithValue("@UserName", user)
                 cmd.Connection = cn
                 UsersAdapter.UpdateCommand = cmd
                 ' If no row matches, no error is raised and the caption still changes.
@@ -91,7 +91,7 @@ Public Class FrmAdduser
 
                 cmd = New OleDbCommand()
                 cmd.CommandText = "UPDATE Users SET Status='No' WHERE UserName= ? ;  "
-                cmd.Parameters.AddWithValue("@UserName", user & " ")
+                cmd.Parameters.AddWithValue("@UserName", user)
                 cmd.Connection = cn
                 UsersAdapter.UpdateCommand = cmd
                 UsersAdapter.UpdateCommand.ExecuteNonQuery()

@@ -99,6 +99,7 @@ Partial Class FrmMenu
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         Me.Timer1.Interval = 1000
         '
         'GroupBox1
