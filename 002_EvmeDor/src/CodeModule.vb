@@ -22,7 +22,7 @@ Partial Module CodeModule
     Public thecurrencymanager As CurrencyManager
     Public users() As String
     Public pwds() As String
-    Public userscopy() As String
+    Public userscopy(0) As String
     Public pwdscopy() As String
     Public ispasswordneeded As Boolean
     Public winTitle As String

@@ -202,7 +202,7 @@ Partial Friend Class mainWindow
         About1.Show()
     End Sub
     Public Sub mnuAdmin_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-
+        Admin.ShowDialog()
     End Sub
     Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim selectioN As Short
