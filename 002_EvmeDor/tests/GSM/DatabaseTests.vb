@@ -49,8 +49,9 @@ Public Class DatabaseTests
                      End Sub)
     End Sub
 
+    ' The log's date filter finds the call on the day picked and on no other; the row found is deleted.
     <Fact>
-    Public Sub ACallIsLoggedAndShownInTheLog()
+    Public Sub ACallIsLoggedShownInTheLogFoundByItsDayAndDeleted()
         OnOwnThread(Sub()
                         MyProject.Forms.mainWindow.txtfn.Text = "SUMMER"
                         startTime = Now.AddSeconds(-65)
@@ -60,6 +61,15 @@ Public Class DatabaseTests
                         log.Show()
                         Dim row = log.DataGridLog.Rows(0)
                         Assert.Equal({"Deployment", "SUMMER", "0:1:5", "0712345678"}, {row.Cells(1).Value, row.Cells(3).Value, row.Cells(4).Value, row.Cells(5).Value})
+                        log.PickDate.Value = Today.AddDays(-1)
+                        log.btnlogS2.PerformClick()
+                        Assert.Equal("of  {0}", log.lblposition.Text)
+                        log.PickDate.Value = Today
+                        log.btnlogS2.PerformClick()
+                        Assert.Equal("of  {1}", log.lblposition.Text)
+                        Assert.Equal({"You are Deleting Log ID: 1 . Do you want continue?"}, ClickAnswering(Sub() log.btnlogDel.PerformClick()))
+                        log.btnViewall.PerformClick()
+                        Assert.Equal("of  {0}", log.lblposition.Text)
                     End Sub)
     End Sub
 End Class

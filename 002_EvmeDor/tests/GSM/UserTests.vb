@@ -1,0 +1,56 @@
+Imports EvmeDor.My
+Imports Microsoft.Win32
+
+' The master user's Status and the login at start, Admin's user list, and the installer a setup
+' program runs.
+Public Class UserTests
+    ' Add User's box writes the master user's Status; at the next start the main menu asks for the
+    ' login only for 'Yes' (one click), not for 'No' (a second click).
+    <Theory>
+    <InlineData(1, True)>
+    <InlineData(2, False)>
+    Public Sub TheProgramAsksForTheLoginAtStartOnlyWhenAddUserRequiresAPassword(clicks As Integer, asked As Boolean)
+        OnOwnThread(Sub()
+                        Dim security = MyProject.Forms.FrmAdduser
+                        security.Show()
+                        For i = 1 To clicks
+                            security.Chkpassword.Checked = Not security.Chkpassword.Checked
+                        Next
+                        security.Close()
+                        Dim opened = ClickAnswering(Sub()
+                                                        MyProject.Forms.frmSplash.Show()
+                                                        PumpUntil(Function() MyProject.Forms.FrmMenu.Visible)
+                                                    End Sub)
+                        Assert.Equal(asked, opened.Contains("frmLogin"))
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AdminOpensFromItsMenuAndAddsAUserThenChangesItsPassword()
+        WithMainMenu(Sub(menu)
+                         Assert.Equal({"Admin"}, ClickAnswering(Sub() MyProject.Forms.frmMDIParent.AdminToolStripMenuItem.PerformClick()))
+                         Dim admin = MyProject.Forms.Admin
+                         admin.Show()
+                         For Each password In {"first", "second"}
+                             admin.UserTxt.Text = "jane"
+                             admin.PwdTxt.Text = password
+                             admin.AddCbt.PerformClick()
+                         Next
+                         Assert.Equal({Nothing, convert1("jane")}, userscopy)
+                         Assert.Equal(convert1("second"), pwdscopy(1))
+                         Assert.Equal("", admin.UserTxt.Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InstallingRegistersTheProgramsClassesForComAndUninstallingRemovesThem()
+        Dim installer As New Installer1()
+        Dim state As New Collections.Hashtable()
+        installer.Install(state)
+        Dim clsid = Registry.ClassesRoot.OpenSubKey("EvmeDor.About1\CLSID").GetValue("")
+        Assert.Equal("EvmeDor.About1", Registry.ClassesRoot.OpenSubKey("CLSID\" & clsid & "\InprocServer32").GetValue("Class"))
+        installer.Uninstall(state)
+        Assert.Null(Registry.ClassesRoot.OpenSubKey("EvmeDor.About1"))
+        Assert.Null(Registry.ClassesRoot.OpenSubKey("CLSID\" & clsid))
+    End Sub
+End Class
