@@ -8,7 +8,8 @@ Public Class BackupTests
     Public Sub New()
         Directory.CreateDirectory(Path.Combine(Root, "dest"))
         Source = Path.Combine(Root, "EvmeDorDB.mdb")
-        File.WriteAllBytes(Source, New Byte(4999) {})
+        ' Small: the backup copies a byte at a time with a progress bar update each, slow under Mono.
+        File.WriteAllBytes(Source, New Byte(499) {})
         With Application.UserAppDataRegistry
             .SetValue("SourcePath", Source)
             .SetValue("DestPath", Path.Combine(Root, "dest", "old", "EvmeDorDB.mdb"))
