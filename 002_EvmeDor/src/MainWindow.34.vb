@@ -27,7 +27,7 @@ Partial Friend Class mainWindow
     Public WithEvents Timermenu As System.Windows.Forms.Timer
 
 #Region "Deploy modem(Sim-Mod-PI)"
-    Private Sub btnDwload2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload2.Click
 
         ' Holds the DialogResult of the prompt. The comparisons below convert the enum values to
         ' match it.
@@ -60,7 +60,7 @@ Partial Friend Class mainWindow
         GetCalender()
 
     End Sub
-    Private Sub btnDwload3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload3.Click
         Dim MsgSave As Short
         SaveChanges()
         If YesChanges = True Then
@@ -85,7 +85,7 @@ Partial Friend Class mainWindow
         GetCalender()
 
     End Sub
-    Private Sub btnDwload4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload4.Click
         Dim MsgSave As Short
         SaveChanges()
         If YesChanges = True Then
@@ -108,7 +108,7 @@ Partial Friend Class mainWindow
         GetCalender()
 
     End Sub
-    Private Sub btnDwload5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload5.Click
 
         Dim MsgSave As Short
         SaveChanges()
@@ -132,7 +132,7 @@ Partial Friend Class mainWindow
         GetCalender()
 
     End Sub
-    Private Sub btnDwload6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload6.Click
         Dim MsgSave As Short
         SaveChanges()
         If YesChanges = True Then
@@ -155,7 +155,7 @@ Partial Friend Class mainWindow
         GetCalender()
 
     End Sub
-    Private Sub btnDwload7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload7.Click
         Dim MsgSave As Short
         SaveChanges()
         If YesChanges = True Then
@@ -178,7 +178,7 @@ Partial Friend Class mainWindow
         GetCalender()
 
     End Sub
-    Private Sub btnDwload8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload8.Click
         Dim MsgSave As Short
         SaveChanges()
         If YesChanges = True Then
@@ -348,7 +348,7 @@ Partial Friend Class mainWindow
         FrmLog.ShowDialog()
 
     End Sub
-    Private Sub lblexp1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp1.TextChanged
 
         Dim diff As String
         Try
@@ -379,7 +379,7 @@ Partial Friend Class mainWindow
         End Try
     End Sub
 
-    Private Sub lblexp2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp2.TextChanged
         Dim diff As String
         Try
 
@@ -401,7 +401,7 @@ Partial Friend Class mainWindow
         End Try
     End Sub
 
-    Private Sub lblexp3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp3.TextChanged
         Dim diff As String
         Try
 
@@ -423,7 +423,7 @@ Partial Friend Class mainWindow
         End Try
     End Sub
 
-    Private Sub lblexp4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp4.TextChanged
         Dim diff As String
         Try
 
@@ -445,7 +445,7 @@ Partial Friend Class mainWindow
         End Try
     End Sub
 
-    Private Sub lblexp5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp5.TextChanged
         Dim diff As String
         Try
 
@@ -467,7 +467,7 @@ Partial Friend Class mainWindow
         End Try
     End Sub
 
-    Private Sub lblexp6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp6.TextChanged
         Dim diff As String
         Try
 
@@ -489,7 +489,7 @@ Partial Friend Class mainWindow
         End Try
     End Sub
 
-    Private Sub lblexp7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp7.TextChanged
         Dim diff As String
         Try
 
@@ -511,7 +511,7 @@ Partial Friend Class mainWindow
         End Try
     End Sub
 
-    Private Sub lblexp8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblexp8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblexp8.TextChanged
         Dim diff As String
         Try
 

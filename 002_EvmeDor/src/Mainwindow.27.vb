@@ -298,7 +298,7 @@ Partial Friend Class mainWindow
 
     End Sub
 
-    Private Sub btnIntero1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero1.Click
         lblTimer.Text = "0:0:0"
 
         ' Nothing is dialled unless the modem check sets finalcheck. The response label is hidden

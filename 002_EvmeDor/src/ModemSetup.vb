@@ -1,4 +1,5 @@
 Imports System.IO.Ports
+Imports System.Linq
 
 ''' <summary>
 ''' The modem search of frmModemSetup. The form makes a new instance for every call, so the
@@ -10,11 +11,14 @@ Public Class ModemSetup
 
     Private Shared SearchPort As SerialPort
 
-    ''' <summary>Fills portlist with the numbers of the machine's "COMn" ports.</summary>
+    ''' <summary>
+    ''' Fills portlist with the numbers of the machine's "COMn" ports. Mono names the machine's ports
+    ''' /dev/ttyS* and opens a port name as a path, so a "COMn" in the working folder is one too.
+    ''' </summary>
     Public Function Available_SerialPorts() As Boolean
         Dim ports As New List(Of Integer)
-        For Each name As String In My.Computer.Ports.SerialPortNames
-            If name.StartsWith("COM") AndAlso IsNumeric(name.Substring(3)) Then ports.Add(CInt(name.Substring(3)))
+        For Each name As String In My.Computer.Ports.SerialPortNames.Concat(IO.Directory.GetFiles(CurDir(), "COM*").Select(AddressOf IO.Path.GetFileName))
+            If name.StartsWith("COM") AndAlso IsNumeric(name.Substring(3)) AndAlso Not ports.Contains(CInt(name.Substring(3))) Then ports.Add(CInt(name.Substring(3)))
         Next
         ports.Sort()
         portlist = ports.ToArray()

@@ -4,6 +4,7 @@
 Public Class frmMDIParent
 
     Private Sub frmMDIParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        mainWindow.LoadModem()
         OpenMainMenu()
     End Sub
 
@@ -14,6 +15,7 @@ Public Class frmMDIParent
 
     Private Sub tOpenMenu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tOpenMenu.Tick
         tOpenMenu.Stop()
+        mainWindow.LoadModem()
         OpenMainMenu()
     End Sub
 

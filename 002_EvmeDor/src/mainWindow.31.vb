@@ -383,7 +383,7 @@ Partial Friend Class mainWindow
     ''' Interrogates the device in slot 2. When finalcheck is False after CheckModemAgain, nothing
     ''' else runs.
     ''' </summary>
-    Private Sub btnIntero2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero2.Click
         lblTimer.Text = "0:0:0"
         CheckModemAgain()
         If finalcheck = True Then
@@ -417,7 +417,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Same sequence as btnIntero2_Click, for slot 3 and mskTel3.
     ''' </summary>
-    Private Sub btnIntero3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero3.Click
         lblTimer.Text = "0:0:0"
         CheckModemAgain()
         If finalcheck = True Then
@@ -443,7 +443,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Same sequence as btnIntero2_Click, for slot 4 and mskTel4.
     ''' </summary>
-    Private Sub btnIntero4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero4.Click
         lblTimer.Text = "0:0:0"
         CheckModemAgain()
         If finalcheck = True Then
@@ -469,7 +469,7 @@ Partial Friend Class mainWindow
     ''' <summary>
     ''' Same sequence as btnIntero2_Click, for slot 5 and mskTel5.
     ''' </summary>
-    Private Sub btnIntero5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero5.Click
         lblTimer.Text = "0:0:0"
         CheckModemAgain()
         If finalcheck = True Then

@@ -17,7 +17,7 @@ Partial Class mainWindow
     ''' TelNoCom is empty while showinterstatus1 runs and holds the field text only when the dialog
     ''' opens. WhichTelno tells the shared InterDialog which of the eight numbers is in use.
     ''' </summary>
-    Private Sub btnIntero6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero6.Click
         lblTimer.Text = "0:0:0"
 
 
@@ -44,7 +44,7 @@ Partial Class mainWindow
         mskTel6.ForeColor = Nothing
     End Sub
 
-    Private Sub btnIntero7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero7.Click
 
         lblTimer.Text = "0:0:0"
 
@@ -70,7 +70,7 @@ Partial Class mainWindow
         mskTel7.ForeColor = Nothing
     End Sub
 
-    Private Sub btnIntero8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIntero8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntero8.Click
 
         lblTimer.Text = "0:0:0"
 

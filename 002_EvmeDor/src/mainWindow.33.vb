@@ -267,7 +267,7 @@ Partial Friend Class mainWindow
         Me.Plegend8.Visible = False
     End Sub
 
-    Private Sub btnDwload1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDwload1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDwload1.Click
         Dim variable As Short
 
         SaveChanges()

@@ -55,8 +55,12 @@ Public NotInheritable Class Pty
             Dim n = If((fds(0).REvents And POLLIN) <> 0, read(master, buf, New IntPtr(buf.Length)).ToInt32(), 0)
             If n > 0 Then
                 open = True
-                Dim answer = far.Receive(buf.Take(n).ToArray())
-                If answer.Length > 0 Then write(master, answer, New IntPtr(answer.Length))
+                Try
+                    Dim answer = far.Receive(buf.Take(n).ToArray())
+                    If answer.Length > 0 Then write(master, answer, New IntPtr(answer.Length))
+                Catch ex As Exception
+                    Console.WriteLine("stand-in: " & ex.ToString())
+                End Try
             ElseIf (fds(0).REvents And POLLHUP) <> 0 OrElse n < 0 Then
                 ' No process holds the slave: the program has closed the port (or not opened it yet).
                 If open Then far.HangUp()

@@ -104,7 +104,7 @@ Public Class Unit
                 Blocks(p(2)) = p.Skip(3).Take(64).ToArray()
             Case "et"
                 Console.WriteLine("unit {0}: upload ended, {1} patterns, {2} calendar days up to {3}", Serial,
-                                  Patterns.Count(Function(x) x IsNot Nothing), Days().Count, EndOfCalendar()?.ToString("dd/MM/yyyy"))
+                                  Patterns.Count(Function(x) x IsNot Nothing AndAlso Enumerable.Range(0, 5).Any(Function(s) Used(x(4 * s)))), Days().Count, EndOfCalendar()?.ToString("dd/MM/yyyy"))
             Case Else
                 Console.WriteLine("unit {0}: unknown packet {1}", Serial, BitConverter.ToString(p))
                 Return Nothing
