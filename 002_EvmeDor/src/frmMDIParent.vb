@@ -150,7 +150,7 @@ Public Class frmMDIParent
     End Sub
 
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
-        mainWindow.PrintToolStripButton_Click(sender, e)
+        mainWindow.PrintPage()
     End Sub
 
     Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click

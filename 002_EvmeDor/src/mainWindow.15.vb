@@ -202,7 +202,7 @@ Partial Friend Class mainWindow
         About1.Show()
     End Sub
     Public Sub mnuAdmin_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-
+        Admin.ShowDialog()
     End Sub
     Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
         Dim selectioN As Short
@@ -535,6 +535,18 @@ Partial Friend Class mainWindow
         ' The whole label is selected on entry, so typing replaces it instead of appending.
         PatternLabelTxt(Index).SelectionStart = 0
         PatternLabelTxt(Index).SelectionLength = PatternLabelTxt(Index).Text.Length
+    End Sub
+
+    Private Sub ClearSelectionCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClearSelectionCbt.Click
+        clearAllSelections()
+    End Sub
+
+    Private Sub ClearAllocationCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ClearAllocationCbt.Click
+        ' initialiseArrays keeps the allocations in the backup that UndoCalendar copies back.
+        initialiseArrays()
+        clearAllSelections()
+        frmMDIParent.UndoToolStripMenuItem.Enabled = True
+        ClearAllocationCbt.Enabled = False
     End Sub
 
     Private Sub ResetCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ResetCbt.Click

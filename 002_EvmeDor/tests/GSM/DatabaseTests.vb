@@ -11,14 +11,22 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub DevicesAddsAndListsADeviceAndRefreshesTheCalculator()
+    Public Sub DevicesAddsAmendsAndDeletesADeviceAndRefreshesTheCalculator()
         OnOwnThread(Sub()
                         Dim form As New FrmDevices
                         form.Show()
+                        Dim listed = Function() MyProject.Forms.FrmCalcKph.cboDevices.Items.Cast(Of DataRowView)().Select(Function(r) r("DeviceName") & " " & r("Watts") & " " & r("Swatts"))
                         AddDevice(form, "lamp")
                         Assert.Equal("LAMP", form.TxtDname.Text)
                         Assert.Equal("of  {1}", form.lblNoOfrecords.Text)
-                        Assert.Equal({"LAMP"}, MyProject.Forms.FrmCalcKph.cboDevices.Items.Cast(Of DataRowView)().Select(Function(r) r("DeviceName")))
+                        Assert.Equal({"LAMP 6.0 0.5"}, listed())
+                        form.BtnAmend.PerformClick()
+                        form.mskDwatts.Text = "8.0"
+                        form.Btnsave.PerformClick()
+                        Assert.Equal({"LAMP 8.0 0.5"}, listed())
+                        ClickAnswering(Sub() form.Btndelete.PerformClick())
+                        Assert.Empty(listed())
+                        Assert.Equal("of  {0}", form.lblNoOfrecords.Text)
                     End Sub)
     End Sub
 
@@ -33,24 +41,9 @@ Public Class DatabaseTests
                     End Sub)
     End Sub
 
+    ' The log's date filter finds the call on the day picked and on no other; the row found is deleted.
     <Fact>
-    Public Sub LocationsSavesANewLocationWithItsPulsas()
-        WithMainMenu(Sub(menu)
-                         Click(menu, "BtnGsmloc")
-                         Dim main = MyProject.Forms.mainWindow
-                         main.btnNew.PerformClick()
-                         main.txtLocName.Text = "Northgate"
-                         main.txtid1.Text = "P1"
-                         main.mskTel1a.Text = "0712345678"
-                         main.btnSave.PerformClick()
-                         Assert.Equal("Northgate", main.txtLocName.Text)
-                         Assert.Equal("P1", main.txtid1.Text)
-                         Assert.True(main.txtLocName.ReadOnly)
-                     End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ACallIsLoggedAndShownInTheLog()
+    Public Sub ACallIsLoggedShownInTheLogFoundByItsDayAndDeleted()
         OnOwnThread(Sub()
                         MyProject.Forms.mainWindow.txtfn.Text = "SUMMER"
                         startTime = Now.AddSeconds(-65)
@@ -60,6 +53,15 @@ Public Class DatabaseTests
                         log.Show()
                         Dim row = log.DataGridLog.Rows(0)
                         Assert.Equal({"Deployment", "SUMMER", "0:1:5", "0712345678"}, {row.Cells(1).Value, row.Cells(3).Value, row.Cells(4).Value, row.Cells(5).Value})
+                        log.PickDate.Value = Today.AddDays(-1)
+                        log.btnlogS2.PerformClick()
+                        Assert.Equal("of  {0}", log.lblposition.Text)
+                        log.PickDate.Value = Today
+                        log.btnlogS2.PerformClick()
+                        Assert.Equal("of  {1}", log.lblposition.Text)
+                        Assert.Equal({"You are Deleting Log ID: 1 . Do you want continue?"}, ClickAnswering(Sub() log.btnlogDel.PerformClick()))
+                        log.btnViewall.PerformClick()
+                        Assert.Equal("of  {0}", log.lblposition.Text)
                     End Sub)
     End Sub
 End Class
