@@ -15,7 +15,7 @@ Partial Friend Class mainWindow
 	''' Validates the slot and the date count, asks for a start time, then deploys. Every check that
 	''' fails shows its own error code and returns before the dialog opens.
 	''' </summary>
-	Private Sub DeployCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub DeployCbt_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DeployCbt.Click
 		Dim IntDatesTotal As Short
 		Dim slotnum, w, x As Short
 		Dim StartTimeDate As DateTime
@@ -83,7 +83,7 @@ Partial Friend Class mainWindow
 	End Sub
 
 	'UPGRADE_WARNING: Event FileSlotTxt.KeyPress may fire when form is initialized. Click for more: 'ms-help://MS.VSCC.v80/dv_commoner/local/redirect.htm?keyword="88B12AE1-6DE0-48A0-86F1-60C0686C026A"'
-	Private Sub FileSlotTxt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub FileSlotTxt_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles FileSlotTxt.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 		Select Case KeyAscii
 			' Only codes 8 to 11 and the digits 0 to 9 get through. Any other key becomes Chr(0)

@@ -13,7 +13,7 @@ Partial Friend Class mainWindow
 	''' interval. The first failure shows a message and returns. Only when all patterns pass are the
 	''' save menus enabled and the allocation page selected.
 	''' </summary>
-	Public Sub Done_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Done.Click
+	Public Sub Done_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Done.Click, DeployBackCbt.Click
 		Dim DurationInMinute(31) As String
 		Dim J, ind As Short
         Dim Dt As Date

@@ -178,7 +178,7 @@ Partial Friend Class mainWindow
 		Instruction.ShowDialog()
 	End Sub
 
-    Private Sub Help3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Help3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Help3.Click
         frmMDIParent.ToolStripStatusLbl.Text = "Help Instructions"
         Instruction.setFrameVisible(2) 'open help at Bypass frame
 

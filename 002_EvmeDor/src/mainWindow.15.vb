@@ -544,7 +544,7 @@ Partial Friend Class mainWindow
         clearAllSelections()
     End Sub
 
-    Public Sub ScanCBT_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Public Sub ScanCBT_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ScanCBT.Click, Command3.Click
         TestConn.CheckState = 0
         ' testmode is True for the whole scan and reset before the result is checked.
         testmode = True

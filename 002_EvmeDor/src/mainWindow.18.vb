@@ -266,7 +266,7 @@ Partial Friend Class mainWindow
 		SSTab1.SelectedIndex = CurrentTab
 	End Sub
 	
-	Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
 		Dim ansciCode As Short = Asc(eventArgs.KeyChar)
 		
 		If ansciCode < 49 And ansciCode > 57 Then

@@ -262,7 +262,7 @@ Partial Friend Class mainWindow
         FrmAdduser.ShowDialog()
     End Sub
 
-    Private Sub FilenameTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FilenameTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilenameTxt.TextChanged
         ' Deploying needs a file name; each non-empty change also moves to the next slot.
         If FilenameTxt.Text <> "" Then
             FileSlotTxt.Enabled = True
@@ -325,7 +325,7 @@ Partial Friend Class mainWindow
         Command3.Cursor = Cursors.Default
     End Sub
 
-    Private Sub TestConn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TestConn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestConn.CheckedChanged
         ' File name entry is open only while the connection test is checked.
         If TestConn.Checked Then
             FilenameTxt.Enabled = True

@@ -384,7 +384,7 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
-    Private Sub BtnMainSim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BtnMainSim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMainSim.Click
         Panel14.Visible = True
         Panelsentto.Visible = True
         GroupBox7.Visible = True
