@@ -7,9 +7,10 @@
 Module Program
     Function Main(args As String()) As Integer
         If args.Length < 2 Then
-            Console.Error.WriteLine("usage: GsmModem COMn number[=serial] ...")
+            Console.Error.WriteLine("usage: GsmModem COMn number[=serial] ... | GsmModem COMn direct")
             Return 2
         End If
+        If args(1) = "direct" Then Return AlmeZo.Serve(args(0)) ' an AlmeZo on a direct link, no modem
         Dim units As New Dictionary(Of String, Unit)
         For Each arg In args.Skip(1)
             Dim parts = arg.Split("="c)
