@@ -10,8 +10,9 @@ Namespace AxMSCommLib
         Inherits Control
         Implements ISupportInitialize
 
-        ' Bytes pass through as characters 0-255, as with MSComm.
-        Private ReadOnly port As New SerialPort With {.Encoding = System.Text.Encoding.GetEncoding(28591)}
+        ' Text goes to and from bytes in the ANSI code page, as with MSComm; so VB's Chr(n) of the callers goes out
+        ' as byte n, and byte n comes back as Chr(n).
+        Private ReadOnly port As New SerialPort With {.Encoding = System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)}
         Private settingsText As String = "9600,N,8,1"
 
         Public Sub New()
@@ -68,9 +69,10 @@ Namespace AxMSCommLib
 
         Public ReadOnly Property Input As Object
             Get
+                ' MSComm's Input does not wait; Mono's SerialPort reads block while nothing has arrived.
+                If port.BytesToRead = 0 Then Return ""
                 If InputLen = 0 Then Return port.ReadExisting()
                 Dim buf(Math.Min(InputLen, port.BytesToRead) - 1) As Char
-                If buf.Length = 0 Then Return ""
                 Return New String(buf, 0, port.Read(buf, 0, buf.Length))
             End Get
         End Property
