@@ -447,7 +447,10 @@ Partial Module CodeModule
             mainWindow.Timer1.Enabled = True
             mainWindow.Timer1.Interval = CShort(mainWindow.TimeoutTxt.Text) * 1000
 
-            WaitForChecksum = mainWindow.MSComm1.Input
+            Do
+                System.Windows.Forms.Application.DoEvents()
+                WaitForChecksum = mainWindow.MSComm1.Input
+            Loop Until WaitForChecksum <> "" Or NoResponseFromDevice
             mainWindow.Timer1.Enabled = False
         Catch ex As Exception
             Recordbug("WaitForCheckSum", ex.Message)

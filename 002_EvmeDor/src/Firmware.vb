@@ -14,9 +14,9 @@ Friend Class Firmware
   dlgOpen.ShowDialog()
   filename = dlgOpen.FileName
 
-  ' A cancelled dialog leaves an empty name, and a name without a backslash is rejected too;
+  ' A cancelled dialog leaves an empty name, and a name without a directory separator is rejected too;
   ' either case disables the deploy frame.
-  If filename <> "" And InStr(filename, "\") > 0 Then
+  If filename <> "" And InStr(filename, IO.Path.DirectorySeparatorChar) > 0 Then
    FilenameLbl.Text = filename
    Frame2.Enabled = True
   Else

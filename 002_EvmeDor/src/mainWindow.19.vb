@@ -334,6 +334,11 @@ Partial Friend Class mainWindow
         End If
     End Sub
 
+    Private Sub Check1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check1.CheckedChanged
+        ' The port box, which ScanCBT_Click reads while "Use COMM Port" is ticked, takes typing only then.
+        Text1.Enabled = Check1.Checked
+    End Sub
+
     Public Sub disablemskbox()
         Dim I As Short
 
