@@ -4,6 +4,7 @@
 Public Class frmMDIParent
 
     Private Sub frmMDIParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        mainWindow.LoadModem()
         OpenMainMenu()
     End Sub
 
@@ -14,6 +15,7 @@ Public Class frmMDIParent
 
     Private Sub tOpenMenu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tOpenMenu.Tick
         tOpenMenu.Stop()
+        mainWindow.LoadModem()
         OpenMainMenu()
     End Sub
 
@@ -148,7 +150,7 @@ Public Class frmMDIParent
     End Sub
 
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
-        mainWindow.PrintToolStripButton_Click(sender, e)
+        mainWindow.PrintPage()
     End Sub
 
     Private Sub HelpToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
