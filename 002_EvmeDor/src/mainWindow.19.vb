@@ -264,7 +264,7 @@ Partial Friend Class mainWindow
         FrmAdduser.ShowDialog()
     End Sub
 
-    Private Sub FilenameTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FilenameTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilenameTxt.TextChanged
         ' Deploying needs a file name; each non-empty change also moves to the next slot.
         If FilenameTxt.Text <> "" Then
             FileSlotTxt.Enabled = True
@@ -327,13 +327,18 @@ Partial Friend Class mainWindow
         Command3.Cursor = Cursors.Default
     End Sub
 
-    Private Sub TestConn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TestConn_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TestConn.CheckedChanged
         ' File name entry is open only while the connection test is checked.
         If TestConn.Checked Then
             FilenameTxt.Enabled = True
         ElseIf Not TestConn.Checked Then
             FilenameTxt.Enabled = False
         End If
+    End Sub
+
+    Private Sub Check1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Check1.CheckedChanged
+        ' The port box, which ScanCBT_Click reads while "Use COMM Port" is ticked, takes typing only then.
+        Text1.Enabled = Check1.Checked
     End Sub
 
     Public Sub disablemskbox()
