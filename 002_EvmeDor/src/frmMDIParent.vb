@@ -15,7 +15,6 @@ Public Class frmMDIParent
 
     Private Sub tOpenMenu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tOpenMenu.Tick
         tOpenMenu.Stop()
-        mainWindow.LoadModem()
         OpenMainMenu()
     End Sub
 
