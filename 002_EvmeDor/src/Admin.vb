@@ -65,8 +65,8 @@ Friend Class Admin
     End Sub
 
     Private Sub CancelButton_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CancelButton_Renamed.Click
-        ' Cancel empties both working lists. OK closes without touching them, so edits are kept
-        ' only through OK.
+        ' Cancel empties both working lists. OK hands them back to users and pwds and saves them, so
+        ' edits are kept only through OK.
         ReDim userscopy(0)
         ReDim pwdscopy(0)
         Me.Close()
@@ -90,6 +90,9 @@ Friend Class Admin
     End Sub
 
     Private Sub OKButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles OKButton.Click
+        users = userscopy
+        pwds = pwdscopy
+        savePasswords()
         Me.Close()
     End Sub
 

@@ -83,6 +83,7 @@ Partial Module CodeModule
         Dim syscode, tb As String
 
         syscode = ""
+        filehandle = FreeFile()
         FileOpen(filehandle, "./swp.dat", OpenMode.Input)
         Input(filehandle, syscode)
         Input(filehandle, i)
@@ -119,6 +120,7 @@ errhandler:
         Dim x As Short, tb As String, ubds As Short
 
         ubds = UBound(users)
+        filehandle = FreeFile()
         FileOpen(filehandle, "./swp.dat", OpenMode.Output)
         If PasswordRequired = True Then
             PrintLine(filehandle, Chr(1))

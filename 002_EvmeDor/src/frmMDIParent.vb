@@ -4,6 +4,7 @@
 Public Class frmMDIParent
 
     Private Sub frmMDIParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        loadPasswords()
         mainWindow.LoadModem()
         OpenMainMenu()
     End Sub

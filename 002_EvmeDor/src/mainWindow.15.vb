@@ -202,6 +202,14 @@ Partial Friend Class mainWindow
         About1.Show()
     End Sub
     Public Sub mnuAdmin_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+        ' Admin edits copies of the users, so Cancel leaves them as they were.
+        If users Is Nothing Then
+            ReDim userscopy(0)
+            ReDim pwdscopy(0)
+        Else
+            userscopy = users.Clone()
+            pwdscopy = pwds.Clone()
+        End If
         Admin.ShowDialog()
     End Sub
     Public Sub mnuExit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

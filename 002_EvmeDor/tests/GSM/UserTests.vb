@@ -25,8 +25,12 @@ Public Class UserTests
                     End Sub)
     End Sub
 
+    ' Admin edits copies of the users: OK saves them to the user file, from which the login knows
+    ' them; Cancel leaves them as they were.
     <Fact>
-    Public Sub AdminOpensFromItsMenuAndAddsAUserThenChangesItsPassword()
+    Public Sub AdminOpensFromItsMenuAndAddsAUserThenChangesItsPasswordWhichOkSavesAndCancelDrops()
+        File.Delete("swp.dat")
+        users = Nothing
         WithMainMenu(Sub(menu)
                          Assert.Equal({"Admin"}, ClickAnswering(Sub() MyProject.Forms.frmMDIParent.AdminToolStripMenuItem.PerformClick()))
                          Dim admin = MyProject.Forms.Admin
@@ -39,7 +43,22 @@ Public Class UserTests
                          Assert.Equal({Nothing, convert1("jane")}, userscopy)
                          Assert.Equal(convert1("second"), pwdscopy(1))
                          Assert.Equal("", admin.UserTxt.Text)
+                         admin.OKButton.PerformClick()
+                         users = Nothing
+                         loadPasswords()
+                         Assert.True(compare(convert1("jane"), convert1("second")))
+                         Assert.False(compare(convert1("jane"), convert1("first")))
+
+                         ClickAnswering(Sub() MyProject.Forms.frmMDIParent.AdminToolStripMenuItem.PerformClick())
+                         admin = MyProject.Forms.Admin
+                         admin.Show()
+                         admin.UserTxt.Text = "jane"
+                         admin.PwdTxt.Text = "third"
+                         admin.AddCbt.PerformClick()
+                         admin.CancelButton_Renamed.PerformClick()
+                         Assert.True(compare(convert1("jane"), convert1("second")))
                      End Sub)
+        File.Delete("swp.dat")
     End Sub
 
     <Fact>
