@@ -225,4 +225,23 @@ Partial Friend Class mainWindow
 
 #End Region
 
+#Region "Under Mono"
+
+    ''' <summary>
+    ''' 512 bytes that hold no reference, laid out after all of this form's references. The form is
+    ''' over 8000 bytes, so Mono keeps it among its large objects, and Mono 6.8's minor collection
+    ''' skips the last 512-byte card of such an object when the object does not start on a card
+    ''' boundary. A new object stored in a field there (the init flag of SSTab1_SelectedIndexChanged's
+    ''' Static local, CommPortName, lblinfo) was then left pointing at freed memory, and a later
+    ''' collection ended the program with a SIGSEGV.
+    ''' </summary>
+    Private ReadOnly lastCardPadding As NoReferences512
+
+    <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, Size:=512)>
+    Private Structure NoReferences512
+        Private unused As Byte
+    End Structure
+
+#End Region
+
 End Class

@@ -74,6 +74,22 @@ Public Class CalendarTests
                      End Sub)
     End Sub
 
+    ' The main window is over 8000 bytes, a large object to Mono, whose minor collection skips the last
+    ' 512 bytes of one that starts off a card boundary; a new object stored in a field there was lost.
+    <Fact>
+    Public Sub TheMainWindowKeepsTheNewObjectsItsLastFieldsHoldAcrossACollection()
+        Dim windows As New List(Of mainWindow), panels As New List(Of Panel)
+        For i = 1 To 30
+            Dim main = CType(Runtime.Serialization.FormatterServices.GetUninitializedObject(GetType(mainWindow)), mainWindow)
+            GC.SuppressFinalize(main)
+            main.pInventory = New Panel()
+            windows.Add(main)
+            panels.Add(main.pInventory)
+        Next
+        GC.Collect(0)
+        Assert.Equal(30, Enumerable.Range(0, 30).Count(Function(i) windows(i).pInventory Is panels(i)))
+    End Sub
+
     ' Opens the calendar from the main menu and types pattern 1, Lights, on from 08:00 to 10:00.
     Private Shared Function DefineLights(menu As FrmMenu) As mainWindow
         Click(menu, "btnCalendar")
