@@ -107,7 +107,8 @@ Public Class BackupTests
     End Sub
 
     ' Under Mono a change of ShowInTaskbar makes the form raise Load again, which shows it anew, so
-    ' only the menu's own answer to Hide is checked here.
+    ' only the menu's own answer to Hide is checked here. Mono makes the new window only at the next
+    ' paint, and a form closed before that paint tries to repaint forever, so Exit waits for it.
     <Fact>
     Public Sub TheTrayMenuHidesAndExits()
         Application.UserAppDataRegistry.SetValue("BackupTime", "11:59:59 PM")
@@ -118,7 +119,7 @@ Public Class BackupTests
                  Function()
                      ticks += 1
                      If ticks = 1 Then form.mnuShowHide.PerformClick() : hideText = form.mnuShowHide.Text
-                     If ticks = 10 Then form.mnuExit.PerformClick()
+                     If ticks >= 10 AndAlso form.IsHandleCreated AndAlso Not form.IsDisposed Then form.mnuExit.PerformClick()
                      Return form.IsDisposed
                  End Function)
         Assert.Equal("Show", hideText)
