@@ -334,6 +334,10 @@ namespace BetterEditBox
 					dtpDate.Value = Conversions.ToDate(txtDate.Text);
 					strValue = dtpDate.Value;
 				}
+				else if (Operators.CompareString(txtDate.Text, "  /  /", false) == 0 & bAllowNull)
+				{
+					strValue = DBNull.Value;
+				}
 				txtDate.ForeColor = System.Drawing.Color.Black;
 				ValidInput = true;
 			}

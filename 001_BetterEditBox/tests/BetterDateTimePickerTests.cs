@@ -84,6 +84,19 @@ namespace BetterEditBox.Tests
 		}
 
 		[Fact]
+		public void ErasingTheDateAndLeavingUnsetsTheValue()
+		{
+			var picker = NewPicker(out var box, out _);
+			box.Text = "04/03/2006";
+			Leave(box);
+			box.Text = "";
+			Leave(box);
+			Assert.Equal(DBNull.Value, picker.Value);
+			Assert.Equal(DBNull.Value, picker.SQLValue);
+			Assert.True(picker.isValid);
+		}
+
+		[Fact]
 		public void TheMaskWritesSAsTheDateSeparator()
 		{
 			var picker = NewPicker(out var box, out _);
