@@ -9,7 +9,7 @@ Partial Friend Class mainWindow
 
     ''' <summary>
     ''' Builds "hour:minute" strings for five periods (i = 0 to 4) and eight columns (0 to 7), e.g.
-    ''' "07" and "30" give "07:30" (into hourOnMinOn/hourOffMinOff, mainWindow.2.vb).
+    ''' "07" and "30" give "07:30" (into hourOnMinOn/hourOffMinOff, mainWindow.NewAndFields.vb).
     ''' </summary>
     Sub GetTimesFromSp()
         Try
