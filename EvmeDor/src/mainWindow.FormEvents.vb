@@ -158,7 +158,7 @@ Partial Friend Class mainWindow
 			Call DoSystemEvents()
 		End If
 	End Sub
-	Sub test()
+	Sub askToSaveBeforeExit()
 
 		Call SaveChanges()
 		If YesChanges Then

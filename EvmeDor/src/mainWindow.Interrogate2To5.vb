@@ -245,7 +245,7 @@ Partial Friend Class mainWindow
     ''' values directly instead of binding them, so moving thecurrencymanager afterwards does not
     ''' change these fields.
     ''' </summary>
-    Sub akk()
+    Sub searchLocationName()
         Try
             Dim searchsql As String
             searchsql = "SELECT * FROM Locations WHERE LocationName LIKE ? "
