@@ -208,6 +208,7 @@ Public Class GsmTests
     <Fact>
     Public Sub InterrogateShowsTheUnitsStateAndUpdateSetsItsClock()
         Bounded(Sub(menu)
+                    Dim deployStarted = Now.ToString("HH:mm dd/MM/yy")
                     Dim main = Deployed(menu, 1)
                     Dim deployedAt = Now.ToString("HH:mm dd/MM/yy")
                     menu.Show()
@@ -239,6 +240,7 @@ Public Class GsmTests
                                                     Return True
                                                 End Function)
                          Assert.Equal({"InterDialog", "TimeDialog"}, opened)
+                         If shown(3) = deployStarted Then deployedAt = deployStarted ' the minute turned during the deploy
                          Assert.Equal({"PULSA 2.10", "PS000001", "WINTER", deployedAt, deployedAt, "05:45 " & Today.AddDays(1).ToString("dd/MM/yy"), Today.AddDays(10).ToString("dd/MM/yy")}, shown)
                          Assert.Contains("unit PS000001: clock set to 02/01/2027 09:15", Said())
                          Assert.Equal({"Deployment " & Unit1, "Interrogation " & Unit1, "Time Update " & Unit1}, LogRows().Distinct())
