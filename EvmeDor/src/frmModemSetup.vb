@@ -45,10 +45,15 @@ Public Class frmModemSetup
                 Worker1.RunWorkerAsync()
             Else
                 MessageBox.Show("There was no Modem found.This could be due to one of the following;" & vbNewLine & "1. Modem is used by another program." & vbNewLine & "2. There is no Modem stalled.", Modemtitle)
+                TimerDelay.Enabled = False
                 Me.lbstatus.Text = "Ready"
                 Exit Sub
             End If
-        Catch
+        Catch err As Exception
+            TimerDelay.Enabled = False
+            Recordbug("Find Modem", err.Message)
+            MessageBox.Show(err.Message, Modemtitle)
+            Me.lbstatus.Text = "Ready"
         End Try
     End Sub
 
