@@ -49,7 +49,7 @@ Friend Class Admin
         'add the new value to the end of the users and passwords arrays
 
         ReDim Preserve userscopy(UBound(userscopy) + 1)
-        ReDim Preserve pwdscopy(UBound(userscopy) + 1)
+        ReDim Preserve pwdscopy(UBound(userscopy))
 
         userscopy(UBound(userscopy)) = convert1(UserTxt.Text)
         ' The password is stored at the same index as its user, which keeps the two lists paired.
@@ -103,6 +103,7 @@ Friend Class Admin
 
 
     Private Sub PwdRequiredChk_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PwdRequiredChk.CheckedChanged
+        PasswordRequired = (PwdRequiredChk.CheckState = CheckState.Checked)
         If PwdRequiredChk.CheckState = CheckState.Checked Then
             MessageBox.Show("checked")
         Else
@@ -137,7 +138,7 @@ Friend Class Admin
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             Finally
-
+                cn.Close()
             End Try
         End If
     End Sub
@@ -150,7 +151,7 @@ Friend Class Admin
                 cn.Open()
                 ' OLE DB placeholders are positional, so the parameters must be added in the same
                 ' order as the question marks.
-                strg = "INSERT INTO Users(UserName,Password,Status) values(?,?,'Yes')"
+                strg = "INSERT INTO Users(UserName,[Password],Status) values(?,?,'Yes')"
                 cmd = New OleDbCommand(strg, cn)
                 cmd.Parameters.AddWithValue("?", user)
                 cmd.Parameters.AddWithValue("?", password)

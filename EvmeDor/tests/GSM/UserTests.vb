@@ -26,7 +26,7 @@ Public Class UserTests
     End Sub
 
     ' Admin edits copies of the users: OK saves them to the user file, from which the login knows
-    ' them; Cancel leaves them as they were.
+    ' them, with the password-required tick; Cancel leaves them as they were.
     <Fact>
     Public Sub AdminOpensFromItsMenuAndAddsAUserThenChangesItsPasswordWhichOkSavesAndCancelDrops()
         File.Delete("swp.dat")
@@ -43,9 +43,13 @@ Public Class UserTests
                          Assert.Equal({Nothing, convert1("jane")}, userscopy)
                          Assert.Equal(convert1("second"), pwdscopy(1))
                          Assert.Equal("", admin.UserTxt.Text)
+                         Assert.Equal({"checked"}, ClickAnswering(Sub() admin.PwdRequiredChk.Checked = True))
+                         Assert.True(admin.PwdRequiredChk.Checked)
                          admin.OKButton.PerformClick()
                          users = Nothing
+                         PasswordRequired = False
                          loadPasswords()
+                         Assert.True(PasswordRequired)
                          Assert.True(compare(convert1("jane"), convert1("second")))
                          Assert.False(compare(convert1("jane"), convert1("first")))
 
