@@ -344,7 +344,7 @@ Partial Module CodeModule
         Catch excep As Exception
             Recordbug("Save file", excep.Message)
 
-            FileClose(filehandle)
+            FileClose(handle)
             Exit Sub
 
         End Try
