@@ -230,10 +230,10 @@ Partial Module CodeModule
                 Exit Sub
             End If
 
-            IFileNo = CType(mainWindow.FileSlotTxt.Text, Short)
-
-            If Trim(CStr(IFileNo)) = "" Then
+            If Trim(mainWindow.FileSlotTxt.Text) = "" Then
                 IFileNo = 1
+            Else
+                IFileNo = CType(mainWindow.FileSlotTxt.Text, Short)
             End If
             ' Length is 2 for "fn", 1 for the slot and 1 per name character. For example, "ABC"
             ' gives 6.
@@ -338,6 +338,9 @@ Partial Module CodeModule
             ' Signals the end of the transfer.
             c = Chr(2) & "et"
             dataOk = WaitForOk(c)
+            If dataOk = False Then
+                Exit Sub
+            End If
 
             mainWindow.GetSerialN()
             Application.DoEvents()
