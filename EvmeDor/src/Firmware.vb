@@ -81,8 +81,9 @@ coms_done:
     Progress.Value = 0
    End If
 
-  Catch
-
+  Catch ex As Exception
+   testmode = False
+   MsgBox("Scan for the AlmeZo device failed: " & ex.Message)
   End Try
  End Sub
  Private Sub ConnectChk_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ConnectChk.CheckStateChanged
@@ -119,7 +120,7 @@ coms_done:
 
    'count the lines in the update file
    pos = 0
-   ' An empty file makes LineInput throw here, and the empty Catch then ends the deploy silently.
+   ' An empty file makes LineInput throw here, and the Catch then ends the deploy.
    Do
     pos = pos + 1
     textline = LineInput(updateport)
@@ -188,8 +189,10 @@ coms_done:
 
    mainWindow.MSComm1.PortOpen = False
    MsgBox("Firmware deployment successful")
-  Catch
-
+  Catch ex As Exception
+   If updateport > 0 Then FileClose(updateport)
+   If nextport > 0 Then FileClose(nextport)
+   MsgBox("Firmware deployment failed: " & ex.Message)
   End Try
  End Sub
 
