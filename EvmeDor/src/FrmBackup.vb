@@ -20,7 +20,7 @@ Public Class FrmBackup
     Private datBackupTime As Date
     Private fAppVisible As Boolean = True
     ''' <summary>
-    ''' Only its DayOfYear is compared with today's in the timer handler. It is set only after a
+    ''' Only its date is compared with today's in the timer handler. It is set only after a
     ''' successful copy.
     ''' </summary>
     Private datLastBackupDate As Date
@@ -91,10 +91,10 @@ Public Class FrmBackup
         Dim sTime As String
         Dim sAmPm As String = ""
 
-        ' The short time string is expected to end in a three-character AM/PM suffix. For example,
+        ' The time string is formatted to end in a three-character AM/PM suffix. For example,
         ' 14:30 under a 12-hour format gives "2:30 PM", which is trimmed to "2:30", and Hour 14
         ' selects PM.
-        sTime = datTime.ToShortTimeString
+        sTime = datTime.ToString("h:mm tt", System.Globalization.CultureInfo.InvariantCulture)
         If datTime.Hour < 12 Then
             cbampm.SelectedItem = "AM"
         Else
@@ -122,7 +122,7 @@ Public Class FrmBackup
         timBackupTimer.Stop()
 
         'First thing we do is check to see if we've already backed up today.
-        If datLastBackupDate.DayOfYear = Now.DayOfYear Then
+        If datLastBackupDate.Date = Now.Date Then
             'Then just start the timer again and return.
             timBackupTimer.Start()
             Exit Sub
@@ -239,6 +239,8 @@ Public Class FrmBackup
                         fBackupErrors = True
                         clsLog.NewLogEntry(Now, "BACKUP ERROR! Error deleting file that was to be overwritten!")
                         MessageBox.Show("An error occurred while deleting a file that was to be overwritten.  This backup cannot continue.", "Backup Failed!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        strmSource.Close()
+                        frmNotify.Close()
                         timBackupTimer.Start()
                         Exit Sub
                     End Try
@@ -266,24 +268,26 @@ Public Class FrmBackup
                 frmNotify.Close()
             Catch ex As Exception
                 'Any file copy errors!!
+                If Not strmDest Is Nothing Then strmDest.Close()
+                If Not strmSource Is Nothing Then strmSource.Close()
                 frmNotify.Close()
 
                 fBackupErrors = True
                 clsLog.NewLogEntry(Now, "BACKUP ERROR! Error copying file to destination directory!")
                 MessageBox.Show("An error has occurred while copying the file.  Backup cannot continue!", Application.ProductName & " - Error Backing Up File!", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-                timBackupTimer.Start()
+                If Not fBackupsPaused Then timBackupTimer.Start()
                 Exit Sub
             End Try
 
             'Finally, if we get this far, the file is all backed up successfully, so set the fBackedUp flag.
             fBackedUp = True
             ' This must be set before the timer restarts. The message box below pumps messages, so
-            ' ticks keep arriving and must exit at the DayOfYear check.
+            ' ticks keep arriving and must exit at the date check.
             datLastBackupDate = Now
 
             clsLog.NewLogEntry(Now, "Backup successfully completed from '" & strSrcFile & "' to '" & strDestFile & "'!")
-            timBackupTimer.Start()
+            If Not fBackupsPaused Then timBackupTimer.Start()
 
             MessageBox.Show("Backup for " & Now.ToShortDateString & " completed at " & Now.ToShortTimeString & ".", _
             Application.ProductName & " - Backup Completed!", MessageBoxButtons.OK)
@@ -366,6 +370,6 @@ Public Class FrmBackup
         objLog.NewLogEntry(Now, "Application started.")
         objLog = Nothing
 
-        Application.Run(frmBackup)
+        frmBackup.Show()
     End Sub
 End Class

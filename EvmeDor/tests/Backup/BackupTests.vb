@@ -81,8 +81,9 @@ Public Class BackupTests
         Assert.True(File.Exists(Copy))
     End Sub
 
+    ' The window shows the backup time in 12-hour form.
     <Fact>
-    Public Sub ADestinationFolderCanBeChosen()
+    Public Sub TheWindowShowsTheBackupTimeAndADestinationFolderCanBeChosen()
         Application.UserAppDataRegistry.SetValue("BackupTime", "11:59:59 PM")
         Dim chosen = Path.Combine(Root, "chosen")
         Directory.CreateDirectory(chosen)
@@ -100,6 +101,7 @@ Public Class BackupTests
                      form.bBrowseDirs.PerformClick()
                      Return True
                  End Function)
+        Assert.Equal({"11:59", "PM"}, {form.tbBackupTime.Text, form.cbAmPm.SelectedItem})
         Dim expected = chosen & "\" & Today & "\EvmeDorDB.mdb"
         Assert.Equal(expected, form.tbDest.Text)
         Assert.Equal(expected, Application.UserAppDataRegistry.GetValue("DestPath"))
