@@ -135,7 +135,8 @@ Public Class FrmDevices
             End If
             thecurrencymanager.Position = thecurrencymanager.Count - 1
             txtpositionNo.Text = thecurrencymanager.Position.ToString + 1
-        Catch
+        Catch ex As Exception
+            Recordbug("Device Last Button", ex.Message)
         End Try
     End Sub
 
