@@ -64,9 +64,9 @@ Public Class FrmLog
             txtposition.Text = thecurrencymanager.Position.ToString + 1
 
             lblposition.Text = "of " & Space(1) & "{" & thecurrencymanager.Count.ToString & "}"
-            ' Holds the row count for CalcTotalMinSec. Assigning to an Int16 throws once the count
-            ' passes 32767.
-            CMCalculate = thecurrencymanager.Count.ToString
+            ' Holds the row count for CalcTotalMinSec. An Int16 holds at most 32767, so the count
+            ' is capped there.
+            CMCalculate = Math.Min(thecurrencymanager.Count, Int16.MaxValue)
 
             DataGridLog.DataSource = ologDT
             lbllogstatus.Text = "Viewing all records"
@@ -113,7 +113,7 @@ Public Class FrmLog
                 txtposition.Text = thecurrencymanager.Position.ToString + 1
 
                 lblposition.Text = "of " & Space(1) & "{" & thecurrencymanager.Count.ToString & "}"
-                CMCalculate = thecurrencymanager.Count.ToString
+                CMCalculate = Math.Min(thecurrencymanager.Count, Int16.MaxValue)
 
                 DataGridLog.DataSource = ologDT
                 lbllogstatus.Text = "Viewing Filter by: Type = " & Space(1) & CboType.Text
@@ -240,10 +240,10 @@ Public Class FrmLog
 
                 Dim drow As DataRow
 
-                ' The row is taken from the table at the grid's current row index. AcceptChanges
+                ' The row is taken from the item bound to the grid's current row. AcceptChanges
                 ' then removes it outright instead of leaving a row marked Deleted. The database
                 ' row is already gone by this point.
-                drow = Me.ologDT.Rows(DataGridLog.CurrentRow.Index)
+                drow = CType(DataGridLog.CurrentRow.DataBoundItem, DataRowView).Row
                 drow.Delete()
 
                 Me.ologDT.AcceptChanges()
@@ -277,7 +277,7 @@ Public Class FrmLog
 
             Dim cmddel As New OleDbCommand
 
-            cmddel.CommandText = "delete from log where Duration LIKE '0:%'  "
+            cmddel.CommandText = "delete from log"
 
             cmddel.Connection = cn
 
@@ -285,7 +285,7 @@ Public Class FrmLog
             oledblogAdapter.DeleteCommand.ExecuteNonQuery()
             ologDT.Clear()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "AlmeZo GSM")
 
         Finally
 
@@ -381,7 +381,7 @@ Public Class FrmLog
             txtposition.Text = thecurrencymanager.Position.ToString + 1
 
             lblposition.Text = "of " & Space(1) & "{" & thecurrencymanager.Count.ToString & "}"
-            CMCalculate = thecurrencymanager.Count.ToString
+            CMCalculate = Math.Min(thecurrencymanager.Count, Int16.MaxValue)
 
             DataGridLog.DataSource = ologDT
             lbllogstatus.Text = "Viewing Filter by: Date = " & Space(1) & PickDate.Text
@@ -426,7 +426,7 @@ Public Class FrmLog
                 txtposition.Text = thecurrencymanager.Position.ToString + 1
 
                 lblposition.Text = "of " & Space(1) & "{" & thecurrencymanager.Count.ToString & "}"
-                CMCalculate = thecurrencymanager.Count.ToString
+                CMCalculate = Math.Min(thecurrencymanager.Count, Int16.MaxValue)
 
                 DataGridLog.DataSource = ologDT
                 lbllogstatus.Text = "Viewing Filter by: Telephone Number = " & Space(1) & mskTelSearch.Text
@@ -467,9 +467,15 @@ Public Class FrmLog
 
                 Duration(y) = DataGridLog.Item(4, y).Value
 
-                MinDur(y) = Mid(Duration(y), 5, 2)
+                Dim DurParts() As String = Duration(y).Split(":"c)
 
-                SecDur(y) = Mid(Duration(y), 3, 1)
+                MinDur(y) = DurParts(DurParts.Length - 1)
+
+                SecDur(y) = DurParts(DurParts.Length - 2)
+
+                If DurParts.Length > 2 Then
+                    MinT = MinT + CInt(DurParts(DurParts.Length - 3)) * 3600
+                End If
 
                 SecT = SecT + MinDur(y)
 

@@ -42,6 +42,7 @@ Public Class DatabaseTests
     End Sub
 
     ' The log's date filter finds the call on the day picked and on no other; the row found is deleted.
+    ' A call of over an hour counts whole in the total, and Delete All Logs empties the log.
     <Fact>
     Public Sub ACallIsLoggedShownInTheLogFoundByItsDayAndDeleted()
         OnOwnThread(Sub()
@@ -60,6 +61,13 @@ Public Class DatabaseTests
                         log.btnlogS2.PerformClick()
                         Assert.Equal("of  {1}", log.lblposition.Text)
                         Assert.Equal({"You are Deleting Log ID: 1 . Do you want continue?"}, ClickAnswering(Sub() log.btnlogDel.PerformClick()))
+                        log.btnViewall.PerformClick()
+                        Assert.Equal("of  {0}", log.lblposition.Text)
+                        startTime = Now.AddSeconds(-3725)
+                        MyProject.Forms.mainWindow.recordlog()
+                        log.btnViewall.PerformClick()
+                        Assert.Equal("01:02:05", log.lbltotalDura.Text)
+                        log.DeleteAllRecords()
                         log.btnViewall.PerformClick()
                         Assert.Equal("of  {0}", log.lblposition.Text)
                     End Sub)
