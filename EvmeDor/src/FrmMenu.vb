@@ -36,7 +36,9 @@ Public Class FrmMenu
             DoSystemEvents()
             frmMDIParent.enableNewMenus()
             frmMDIParent.openMainform()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "EvmeDor GSM")
+            Recordbug("calendar Menu", ex.Message)
         Finally
             mainWindow.WindowState = FormWindowState.Maximized
             System.Threading.Thread.Sleep(500)
@@ -104,7 +106,9 @@ Public Class FrmMenu
             End If
             mainWindow.Panelsentto.Visible = False
             DoApplicationEvents(100)
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "EvmeDor GSM")
+            Recordbug("locations Menu", ex.Message)
         Finally
             DoSystemEvents()
             System.Threading.Thread.Sleep(700)
@@ -173,7 +177,8 @@ Public Class FrmMenu
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "EvmeDor GSM")
+            Recordbug("user login", ex.Message)
         End Try
     End Sub
 
