@@ -80,8 +80,8 @@ Public Class InterDialog
 
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
-            ' The port was just opened, so these controls are disabled here; nothing in this
-            ' method enables them again.
+            ' The port was just opened, so these controls are disabled here; only the error
+            ' handler in this method enables them again.
             BtnConnect.Enabled = Not OpenCOmmPort.IsOpen
             BtnSdatetime.Enabled = Not OpenCOmmPort.IsOpen
             mainWindow.GroupBDeploy.Enabled = Not OpenCOmmPort.IsOpen
@@ -137,6 +137,15 @@ Public Class InterDialog
             SendDateTime = False
         Catch ex As Exception
             Recordbug("Inter connect", ex.Message)
+            SendDateTime = False
+            lblPulsaC.ForeColor = Color.Red
+            lblPulsaC.Text = "Connection failed!"
+            BtnConnect.Enabled = True
+            BtnSdatetime.Enabled = True
+            mainWindow.GroupBDeploy.Enabled = True
+            mainWindow.Panelnav.Enabled = True
+            mainWindow.GroupFilter.Enabled = True
+            mainWindow.GroupBDest.Cursor = Cursors.Default
         Finally
             ' This runs on every path, including errors. It drops DTR and RTS but leaves the port
             ' open until the dialog closes.
