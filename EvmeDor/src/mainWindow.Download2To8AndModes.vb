@@ -555,13 +555,14 @@ Partial Friend Class mainWindow
     End Sub
     ''' <summary>
     ''' Checks mskTel1a for a clash with the other unit numbers. It returns False after the first
-    ''' match, with both fields shown in yellow and a message. It returns True and resets the two
+    ''' match, with both fields shown in yellow and a message. It returns True and resets the
     ''' fields to white otherwise.
     ''' </summary>
     Function ValidatemskTel1a() As Boolean
 
         Dim i As Short
         Dim myTelno(7) As String
+        Dim myFields() As Control = {Me.mskTel2, Me.mskTel3, Me.mskTel4, Me.mskTel5, Me.mskTel6, Me.mskTel7, Me.mskTel8}
         myTelno(0) = Me.mskTel1a.Text
         myTelno(1) = Me.mskTel2.Text
         myTelno(2) = Me.mskTel3.Text
@@ -573,12 +574,11 @@ Partial Friend Class mainWindow
         ' An empty mskTel1a skips the comparison and counts as valid.
         If myTelno(0) <> "" Then
             i = 1
-            ' i runs from 1 to 3, so myTelno(1) to myTelno(3) are compared in this loop. Entries 4
-            ' to 7 are filled in but play no part in it.
-            While i <= 3
+            ' i runs from 1 to 7, so myTelno(1) to myTelno(7) are compared in this loop.
+            While i <= 7
                 If myTelno(0) = myTelno(i) Then
                     Me.mskTel1a.BackColor = Color.Yellow
-                    Me.mskTel2.BackColor = Color.Yellow
+                    myFields(i - 1).BackColor = Color.Yellow
                     MessageBox.Show("Duplicate")
                     Return (False)
                 ElseIf myTelno(0) = myTelno(2) Then
@@ -594,7 +594,9 @@ Partial Friend Class mainWindow
         ' Reached on every non-duplicate path, including the empty case, so an earlier yellow
         ' highlight is cleared here.
         Me.mskTel1a.BackColor = Color.White
-        Me.mskTel2.BackColor = Color.White
+        For Each fld As Control In myFields
+            fld.BackColor = Color.White
+        Next
         Return (True)
     End Function
 
