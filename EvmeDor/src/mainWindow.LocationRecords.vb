@@ -59,6 +59,7 @@ Partial Friend Class mainWindow
             olocationDT.Clear()
             oledblocationAdapter.Fill(olocationDT)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -234,7 +235,7 @@ Partial Friend Class mainWindow
             "{" & thecurrencymanager.Count.ToString() & "}"
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' Runs even when loading fails, so the empty-records handling and the modem settings
             ' are always refreshed.
