@@ -8,6 +8,7 @@ Public Class frmLoadStatus
 
     Public Sub showStatus(ByVal status As String)
         Me.lblStatusInfo.Text = "Loading" + Space(1) + status + "...."
+        Me.lblStatusInfo.Refresh()
         ' Blocks the calling thread two seconds so each step stays readable.
         System.Threading.Thread.Sleep(2000)
     End Sub
