@@ -144,8 +144,8 @@ Partial Friend Class mainWindow
 				' Yes, No and Cancel.
 				If response = MsgBoxResult.Yes Then
 					Call SaveCalendar()
-					' Choosing Yes saves and keeps the window open.
-					eventArgs.Cancel = True
+					' Choosing Yes saves and then lets the window close.
+					frmMDIParent.tOpenMenu.Start()
 				ElseIf response = MsgBoxResult.No Then
 					frmMDIParent.tOpenMenu.Start()
 				ElseIf response = MsgBoxResult.Cancel Then
@@ -154,7 +154,7 @@ Partial Friend Class mainWindow
 			Else
 				frmMDIParent.tOpenMenu.Start()
 			End If
-			OpenCOmmPort.Close()
+			If Not eventArgs.Cancel Then OpenCOmmPort.Close()
 			Call DoSystemEvents()
 		End If
 	End Sub
@@ -204,13 +204,13 @@ Partial Friend Class mainWindow
 		HScroll1.Width = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX((Me.ClientRectangle.Width)) - VB6.PixelsToTwipsX((VScroll1.Width)))
 
 
-		If HScroll1.Visible Then
+		If VScroll1.Visible Then
 			lVscrollWidth = VB6.PixelsToTwipsX((VScroll1.Width))
 		Else
 			lVscrollWidth = 0
 		End If
 
-		If VScroll1.Visible Then
+		If HScroll1.Visible Then
 			lHScrollHeight = VB6.PixelsToTwipsY((HScroll1.Height))
 		Else
 			lHScrollHeight = 0
@@ -243,13 +243,13 @@ Partial Friend Class mainWindow
 			HScroll1.SmallChange = 250
 		End If
 
-		If HScroll1.Visible Then
+		If VScroll1.Visible Then
 			lVscrollWidth = VB6.PixelsToTwipsX((VScroll1.Width))
 		Else
 			lVscrollWidth = 0
 		End If
 
-		If VScroll1.Visible Then
+		If HScroll1.Visible Then
 			lHScrollHeight = VB6.PixelsToTwipsY((HScroll1.Height))
 		Else
 			lHScrollHeight = 0
