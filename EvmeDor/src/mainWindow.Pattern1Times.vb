@@ -65,7 +65,7 @@ Partial Friend Class mainWindow
 
             'Day selection
 
-            chooseDay1 = VB6.GetItemString(DaySelectionCbo, DaySelectionCbo.SelectedIndex) 'day selected in combo box
+            chooseDay1 = If(DaySelectionCbo.SelectedIndex >= 0, VB6.GetItemString(DaySelectionCbo, DaySelectionCbo.SelectedIndex), "") 'day selected in combo box
             ' The group entries keep their full names in chooseDay1, which never equals a
             ' three-letter "ddd" value. For those groups, only the flags passed to dateSelected
             ' can mark a day.
