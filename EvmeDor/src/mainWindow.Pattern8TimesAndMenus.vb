@@ -271,9 +271,10 @@ Partial Friend Class mainWindow
         SaveChanges()
         If YesChanges = True Then
             selectioN = MsgBox("Do you want to save your work before starting a new project?", vbYesNo, "Caution")
-            ' Only the No answer resets the project; Yes saves and leaves the current work loaded.
+            ' Both answers reset the project; Yes saves first and resets only when the work has a file.
             If selectioN = vbYes Then
                 SaveCalendar()
+                If currentFile <> "" Then newproject()
 
             ElseIf selectioN = vbNo Then
 
@@ -465,6 +466,8 @@ Partial Friend Class mainWindow
                 Printfilename = dlgOpen.FileName
                 fileopened = False
             End Try
+        Else
+            fileopened = False
         End If
     End Sub
 
@@ -584,7 +587,7 @@ Partial Friend Class mainWindow
                 ' AndAlso sends "AT" only when the port setup succeeded.
                 If CommPortSetup(CShort(Val(Text1.Text))) AndAlso WaitForAck("AT") Then
                     TestConn.CheckState = 1
-                    ChosenCommPort = i
+                    ChosenCommPort = CShort(Val(Text1.Text))
 
                     frmMDIParent.ToolStripStatusLbl.Text = "Loading data from AlmeZo...."
                     Call GetFileDetails("RF")
@@ -632,6 +635,9 @@ Partial Friend Class mainWindow
 
         Catch x As Exception
             Recordbug("Connect", x.Message)
+            testmode = False
+            wait2.Close()
+            cursordefault()
 
         Finally
             ' NextSlot runs whether the scan found a device, found none or raised an error.
