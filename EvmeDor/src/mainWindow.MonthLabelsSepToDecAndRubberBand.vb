@@ -269,7 +269,7 @@ Partial Friend Class mainWindow
 	Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
 		Dim ansciCode As Short = Asc(eventArgs.KeyChar)
 		
-		If ansciCode < 49 And ansciCode > 57 Then
+		If (ansciCode < 48 Or ansciCode > 57) And ansciCode <> 8 Then
 			ansciCode = 0
 		End If
 		eventArgs.KeyChar = Chr(ansciCode)
