@@ -40,6 +40,7 @@ Partial Friend Class mainWindow
 
         ' This smaller regular font replaces the title font and is used for every pattern line and
         ' for the date.
+        printFont.Dispose()
         printFont = New System.Drawing.Font("Arial Narrow", 11, FontStyle.Regular)
         ' Advancing before pattern 1 gives the title a full gap of its own. Text is drawn from a
         ' point, so it never wraps. A long label or long entries run past the right margin instead
@@ -147,6 +148,7 @@ Partial Friend Class mainWindow
         yPos = yPos + Line_gap
 
         e.Graphics.DrawString(Currentdate, printFont, Brushes.Black, leftMargin, yPos)
+        printFont.Dispose()
 
         ' Only one page is ever produced. Nothing measures whether the eight lines fit, so the
         ' layout relies on the top margin plus 440 units staying above the date.
