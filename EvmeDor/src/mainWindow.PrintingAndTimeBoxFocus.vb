@@ -17,6 +17,7 @@ Partial Friend Class mainWindow
 
         AllocDoc1.DefaultPageSettings.Landscape = True
 
+        If m_PrintBitmap IsNot Nothing Then m_PrintBitmap.Dispose()
         m_PrintBitmap = GetFormImage()
 
         Try
@@ -47,6 +48,7 @@ Partial Friend Class mainWindow
         AllocDoc1.DefaultPageSettings.Landscape = True
 
 
+        If m_PrintBitmap IsNot Nothing Then m_PrintBitmap.Dispose()
         m_PrintBitmap = GetFormImage()
 
         Try
@@ -112,6 +114,8 @@ Partial Friend Class mainWindow
         ' Both handles are released before the bitmap is returned. Until then the two Graphics
         ' objects stay locked, and FormBitmap is not guaranteed to hold the copied pixels.
         MemoryGraphics.ReleaseHdc(PrintDC)
+        FormGraphics.Dispose()
+        MemoryGraphics.Dispose()
 
         ' Return the drawn bitmap
         Return FormBitmap
@@ -148,6 +152,7 @@ Partial Friend Class mainWindow
 
         PrintFont = New Font("Arial Narrow", 13, FontStyle.Bold)
         e.Graphics.DrawString("EvmeDor GSM", PrintFont, System.Drawing.Brushes.Black, LeftMgn, TopMgn)
+        PrintFont.Dispose()
 
 
         ' Two detail steps put the image 40 units below the top of the title. The 13 point bold
@@ -162,6 +167,7 @@ Partial Friend Class mainWindow
         YPos = YPos + vSpacing
         PrintFont = New Font("Arial Narrow", 11, FontStyle.Regular)
         e.Graphics.DrawString(Currentdate + Space(10) + "Lormenex" + Space(10) + Printfilename, PrintFont, System.Drawing.Brushes.Black, LeftMgn, YPos)
+        PrintFont.Dispose()
 
 
         YPos = YPos + vSpacing
