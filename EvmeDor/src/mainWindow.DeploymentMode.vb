@@ -398,6 +398,7 @@ Partial Friend Class mainWindow
         CurrentTab = 3
         SSTab1.SelectedIndex = CurrentTab
 
+        _SSTab1_TabPage0.Text = ""
         _SSTab1_TabPage1.Text = ""
         _SSTab1_TabPage2.Text = ""
 
