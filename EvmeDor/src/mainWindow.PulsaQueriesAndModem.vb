@@ -192,7 +192,7 @@ Partial Friend Class mainWindow
 
         Catch ex As Exception
         Finally
-            timhangup.Enabled = False
+            timhangup.Enabled = True
         End Try
 
     End Sub
@@ -319,6 +319,7 @@ Partial Friend Class mainWindow
             ans = echoOff()
 
             If ans = False Then
+                OpenCOmmPort.Close()
                 Exit Sub
             End If
 
@@ -461,6 +462,7 @@ Partial Friend Class mainWindow
             frmMDIParent.ToolStripStatusLbl.Text = "Ready"
 
         Catch ex As Exception
+            MessageBox.Show("An Error occurred while populating Switching Pattern and Calendar, Please try again", "EvmeDor GSM")
         Finally
 
             enableDwloadBt()
@@ -603,6 +605,7 @@ Partial Friend Class mainWindow
 
             OpenCOmmPort.Write("AT" & vbCr)
             Sleep(200)
+            OpenCOmmPort.ReadTimeout = 5000
             ' Lines are read until one contains OK, so the echoed AT and blank lines are skipped.
             Do
                 ModemResp = OpenCOmmPort.ReadLine
@@ -651,6 +654,8 @@ Partial Friend Class mainWindow
 
         Dim X As Int32
 
+        IsModemFound = False
+
         'Check each port
         For X = 0 To 9
             'If port is checked on port list...
@@ -659,7 +664,6 @@ Partial Friend Class mainWindow
                 If IsPortAvailable(X + 1) Then
 
                     ' The loop does not stop on a match, so the highest-numbered modem port wins.
-                    ' IsModemFound is never reset here and keeps a True from an earlier search.
                     If IsPortAModem(X + 1) = True Then
                         IsModemFound = True
                         ModemPort = X + 1
