@@ -171,7 +171,7 @@ Partial Friend Class mainWindow
             lblup1.Text = table.Rows(0).Item("LastUpdate1")
             lblfn1.Text = table.Rows(0).Item("FileName1")
             lblexp1.Text = table.Rows(0).Item("ExpiryDate1")
-            mskTel1v.Text = table.Rows(0).Item(" PulsaVno1")
+            mskTel1v.Text = table.Rows(0).Item("PulsaVno1")
 
         Catch
         End Try
@@ -182,7 +182,7 @@ Partial Friend Class mainWindow
             lblup2.Text = table.Rows(0).Item("LastUpdate2")
             lblfn2.Text = table.Rows(0).Item("FileName2")
             lblexp2.Text = table.Rows(0).Item("ExpiryDate2")
-            mskTel2v.Text = table.Rows(0).Item(" PulsaVno2")
+            mskTel2v.Text = table.Rows(0).Item("PulsaVno2")
 
         Catch
         End Try
@@ -193,7 +193,7 @@ Partial Friend Class mainWindow
             lblup3.Text = table.Rows(0).Item("LastUpdate3")
             lblfn3.Text = table.Rows(0).Item("FileName3")
             lblexp3.Text = table.Rows(0).Item("ExpiryDate3")
-            mskTel3v.Text = table.Rows(0).Item(" PulsaVno3")
+            mskTel3v.Text = table.Rows(0).Item("PulsaVno3")
 
         Catch
         End Try
@@ -204,7 +204,7 @@ Partial Friend Class mainWindow
             lblup4.Text = table.Rows(0).Item("LastUpdate4")
             lblfn4.Text = table.Rows(0).Item("FileName4")
             lblexp4.Text = table.Rows(0).Item("ExpiryDate4")
-            mskTel4v.Text = table.Rows(0).Item(" PulsaVno4")
+            mskTel4v.Text = table.Rows(0).Item("PulsaVno4")
 
         Catch
         End Try
@@ -215,7 +215,7 @@ Partial Friend Class mainWindow
             lblup5.Text = table.Rows(0).Item("LastUpdate5")
             lblfn5.Text = table.Rows(0).Item("FileName5")
             lblexp5.Text = table.Rows(0).Item("ExpiryDate5")
-            mskTel5v.Text = table.Rows(0).Item(" PulsaVno5")
+            mskTel5v.Text = table.Rows(0).Item("PulsaVno5")
 
         Catch
         End Try
@@ -226,7 +226,7 @@ Partial Friend Class mainWindow
             lblup6.Text = table.Rows(0).Item("LastUpdate6")
             lblfn6.Text = table.Rows(0).Item("FileName6")
             lblexp6.Text = table.Rows(0).Item("ExpiryDate6")
-            mskTel6v.Text = table.Rows(0).Item(" PulsaVno6")
+            mskTel6v.Text = table.Rows(0).Item("PulsaVno6")
 
         Catch
         End Try
@@ -237,7 +237,7 @@ Partial Friend Class mainWindow
             lblup7.Text = table.Rows(0).Item("LastUpdate7")
             lblfn7.Text = table.Rows(0).Item("FileName7")
             lblexp7.Text = table.Rows(0).Item("ExpiryDate7")
-            mskTel7v.Text = table.Rows(0).Item(" PulsaVno7")
+            mskTel7v.Text = table.Rows(0).Item("PulsaVno7")
 
         Catch
         End Try
@@ -248,7 +248,7 @@ Partial Friend Class mainWindow
             lblup8.Text = table.Rows(0).Item("LastUpdate8")
             lblfn8.Text = table.Rows(0).Item("FileName8")
             lblexp8.Text = table.Rows(0).Item("ExpiryDate8")
-            mskTel8v.Text = table.Rows(0).Item(" PulsaVno8")
+            mskTel8v.Text = table.Rows(0).Item("PulsaVno8")
 
         Catch
         End Try
