@@ -24,6 +24,7 @@ Partial Friend Class mainWindow
 		Dim mydsNetEventSearch As DataTable
 		Dim Ctr As Short
 		Dim ParamCtr As Integer
+		Dim RowIdx As Integer
 		' Reset on every call, so the flag reflects only this search. It is never set back to
 		' False inside the loop once a duplicate is found.
 		foundinSearch = False
@@ -85,11 +86,14 @@ Partial Friend Class mainWindow
 					RecordCount = CInt(ADRecordCount)
 					
 					If RecordCount <> 0 Then
-						' Only the first returned row is read. Its first column is taken as the
-						' location id and its second as the location name, so this depends on the
-						' column order of the Locations table.
-						HoldLocid = mydsNetEventSearch.Rows(0).Item(0).ToString()
-						HoldLocName = mydsNetEventSearch.Rows(0).Item(1).ToString()
+						' The returned rows are read until one belongs to another location. Its
+						' first column is taken as the location id and its second as the location
+						' name, so this depends on the column order of the Locations table.
+						For RowIdx = 0 To RecordCount - 1
+							HoldLocid = mydsNetEventSearch.Rows(RowIdx).Item(0).ToString()
+							HoldLocName = mydsNetEventSearch.Rows(RowIdx).Item(1).ToString()
+							If HoldLocid <> lblloc.Text Then Exit For
+						Next RowIdx
 						
 						' A match in the location being edited (lblloc.Text) is not treated as a
 						' duplicate. Saving a location again with its own unchanged numbers
