@@ -231,9 +231,11 @@ Partial Friend Class mainWindow
                 connection.Fill(dt)
 
                 Telvalidmanager = BindingContext(dt)
-                MessageBox.Show(CStr(dt.Rows(0)("LocationName")))
-                MessageBox.Show("count" & CShort(Telvalidmanager.Count.ToString))
-                searchForduplicates = False
+                If dt.Rows.Count > 0 Then
+                    MessageBox.Show(CStr(dt.Rows(0)("LocationName")))
+                    MessageBox.Show("count" & CShort(Telvalidmanager.Count.ToString))
+                    searchForduplicates = False
+                End If
             Catch ex As Exception
                 Recordbug("Duplicate", ex.Message)
             End Try
