@@ -204,6 +204,17 @@ Partial Class mainWindow
     Public Sub ValidateTelphoneNumbers()
         EmptyTelNoBkcolor()                 'SP10108
         ' Blank fields are skipped, since two blank fields compare equal.
+        Dim others() As Control = {mskTel2, mskTel3, mskTel4, mskTel5, mskTel6, mskTel7, mskTel8}
+        For a As Integer = 0 To others.Length - 2
+            For b As Integer = a + 1 To others.Length - 1
+                If others(a).Text <> "" AndAlso others(a).Text = others(b).Text Then
+                    others(a).BackColor = Drawing.Color.Yellow
+                    others(b).BackColor = Drawing.Color.Yellow
+                    MessageBox.Show("Two Plusas cannot have the same Telephone Number." + ControlChars.CrLf + " Please correct before continuing.", "EvmeDor GSM", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+                End If
+            Next
+        Next
         If mskTel1a.Text <> "" Then
             If mskTel1a.Text = mskTel2.Text Then
                 mskTel1a.BackColor = Drawing.Color.Yellow
@@ -618,6 +629,8 @@ Partial Class mainWindow
                 Case selected_Year(3)
                     year = 3
                     YearCbo.SelectedIndex = 3
+                Case Else
+                    year = -1
             End Select
             ' Cycle arrives 1-based and the array is 0-based, so valid input is 1 to 31.
             cycle = cycle - 1
@@ -652,7 +665,7 @@ Partial Class mainWindow
         Catch e1 As Exception
             Recordbug("Convert Calendar", e1.Message)
         Finally
-            selectionAllocations(cycle, day, year) = 0
+            If year >= 0 Then selectionAllocations(cycle, day, year) = 0
         End Try
     End Sub
 End Class
