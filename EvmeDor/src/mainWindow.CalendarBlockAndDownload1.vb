@@ -501,7 +501,7 @@ Partial Friend Class mainWindow
             frmMDIParent.ToolStripStatusLbl.Text = "Ready"
         ElseIf WhichTelno = 8 Then
             lblStatus8.ForeColor = System.Drawing.Color.Empty
-            lblStatus8.Font = New Font(lblStatus1.Font, FontStyle.Regular)
+            lblStatus8.Font = New Font(lblStatus8.Font, FontStyle.Regular)
             lblStatus8.Text = "Not Selected"
             mskTel8.BackColor = System.Drawing.Color.Empty
             mskTel8.ForeColor = System.Drawing.Color.Empty
