@@ -93,10 +93,11 @@ Partial Friend Class mainWindow
     Public Sub DrawImagePoint(ByVal e As PaintEventArgs)
         ' The relative path resolves against the current working directory, not the program's
         ' folder. A missing file throws here, and this method does not catch it.
-        Dim Img As Image = Image.FromFile("errorcode1.bmp")
-        Dim ptlogo As New Point(100, 100)
+        Using Img As Image = Image.FromFile("errorcode1.bmp")
+            Dim ptlogo As New Point(100, 100)
 
-        e.Graphics.DrawImage(Img, ptlogo)
+            e.Graphics.DrawImage(Img, ptlogo)
+        End Using
 
     End Sub
 
@@ -128,6 +129,7 @@ Partial Friend Class mainWindow
         ' Assigning Now to a String field converts it with the current culture, so the printed
         ' date format follows the machine's regional settings.
         Currentdate = Now
+        fprint.Dispose()
         fprint = New Font("Arial", 11, FontStyle.Regular)
         e.Graphics.DrawString("School Name:" & Space(3) & _
                              txtLocName.Text & vbNewLine & vbNewLine & _
@@ -140,6 +142,7 @@ Partial Friend Class mainWindow
                              leftside, topside)
 
         topside = topside + SpacingLarge
+        fprint.Dispose()
         fprint = New Font("Arial", 11, FontStyle.Underline)
 
         e.Graphics.DrawString("No." & _
@@ -150,6 +153,7 @@ Partial Friend Class mainWindow
                               fprint, Brushes.Black, leftside, topside)
 
         topside = topside + SpacingSmall
+        fprint.Dispose()
         fprint = New Font("Arial", 11, FontStyle.Regular)
         ' Each unit row is three DrawString calls at the same point. The first draws the row
         ' number and inventory number, the second the voice/text number after 50 spaces, and the
@@ -231,6 +235,7 @@ Partial Friend Class mainWindow
                               fprint, Brushes.Black, leftside, topside)
         e.Graphics.DrawString(Currentdate, fprint, Brushes.Black, leftside, Rightside)
 
+        fprint.Dispose()
         Rightside = Rightside + SpacingSmall
 
         ' The whole sheet fits on one page, so the job ends after this call.
@@ -322,12 +327,13 @@ Partial Friend Class mainWindow
 
             End If
 
-            OpenCOmmPort.Close()
         Catch excep As Exception
 
             ' Failures opening the port or talking to the modem are logged under "reset" and not
             ' shown to the user.
             Recordbug("reset", excep.Message)
+        Finally
+            OpenCOmmPort.Close()
         End Try
 
     End Sub
