@@ -935,7 +935,7 @@ Partial Class mainWindow
         Me.DateTimePicker2.Enabled = False
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTimePicker2.Location = New System.Drawing.Point(289, 30)
-        Me.DateTimePicker2.MaxDate = New Date(2010, 12, 31, 0, 0, 0, 0)
+        Me.DateTimePicker2.MaxDate = New Date(2020, 12, 31, 0, 0, 0, 0)
         Me.DateTimePicker2.MinDate = New Date(2005, 1, 1, 0, 0, 0, 0)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Size = New System.Drawing.Size(72, 20)
