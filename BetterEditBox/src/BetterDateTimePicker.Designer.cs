@@ -2,6 +2,7 @@ using System;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Drawing;
+using System.Globalization;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using Microsoft.VisualBasic;
@@ -147,7 +148,7 @@ namespace BetterEditBox
 			set
 			{
 				bAllowNull = value;
-				txtDate.Text = Conversions.ToString(Interaction.IIf(bAllowNull, "", getDTPFormatedValue(Conversions.ToString(DateTime.Today.Date))));
+				txtDate.Text = Conversions.ToString(Interaction.IIf(bAllowNull, "", getDTPFormatedValue(DateTime.Today.ToString(dtpDate.CustomFormat, CultureInfo.InvariantCulture))));
 				if (bAllowNull)
 					Value = DBNull.Value;
 			}
@@ -249,7 +250,7 @@ namespace BetterEditBox
 				{
 					strValue = RuntimeHelpers.GetObjectValue(value);
 					dtpDate.Value = Conversions.ToDate(strValue);
-					txtDate.Text = getDTPFormatedValue(Conversions.ToString(strValue));
+					txtDate.Text = getDTPFormatedValue(dtpDate.Value.ToString(dtpDate.CustomFormat, CultureInfo.InvariantCulture));
 				}
 				catch (Exception ex)
 				{
@@ -322,7 +323,7 @@ namespace BetterEditBox
 			if (!bAllowNull)
 			{
 				dtpDate.Value = System.DateTime.Today.Date;
-				txtDate.Text = getDTPFormatedValue(Conversions.ToString(dtpDate.Value));
+				txtDate.Text = getDTPFormatedValue(dtpDate.Value.ToString(dtpDate.CustomFormat, CultureInfo.InvariantCulture));
 			}
 		}
 		private void txtDate_Leave(System.Object eventSender, System.EventArgs eventArgs)
@@ -331,7 +332,7 @@ namespace BetterEditBox
 			{
 				if (Operators.CompareString(txtDate.Text, "  /  /", false) != 0 & !Checked)
 				{
-					dtpDate.Value = Conversions.ToDate(txtDate.Text);
+					dtpDate.Value = DateTime.ParseExact(txtDate.Text, dtpDate.CustomFormat, CultureInfo.InvariantCulture);
 					strValue = dtpDate.Value;
 				}
 				else if (Operators.CompareString(txtDate.Text, "  /  /", false) == 0 & bAllowNull)
@@ -353,7 +354,7 @@ namespace BetterEditBox
 		{
 			try
 			{
-				txtDate.Text = getDTPFormatedValue(Conversions.ToString(dtpDate.Value));
+				txtDate.Text = getDTPFormatedValue(dtpDate.Value.ToString(dtpDate.CustomFormat, CultureInfo.InvariantCulture));
 				strValue = dtpDate.Value;
 				txtDate.ForeColor = System.Drawing.Color.Black;
 				ValidInput = true;

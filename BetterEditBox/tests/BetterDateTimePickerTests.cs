@@ -37,6 +37,26 @@ namespace BetterEditBox.Tests
 		}
 
 		[Fact]
+		public void TypingADateFollowsTheChosenFormatNotTheMachineCulture()
+		{
+			var culture = System.Threading.Thread.CurrentThread.CurrentCulture;
+			System.Threading.Thread.CurrentThread.CurrentCulture = new System.Globalization.CultureInfo("en-US");
+			try
+			{
+				var picker = NewPicker(out var box, out _);
+				box.Text = "13/03/2006";
+				Leave(box);
+				Assert.True(picker.isValid);
+				Assert.Equal("13/03/2006", box.Text);
+				Assert.Equal(13, picker.Day);
+			}
+			finally
+			{
+				System.Threading.Thread.CurrentThread.CurrentCulture = culture;
+			}
+		}
+
+		[Fact]
 		public void PickingFromTheDropDownFillsTheBox()
 		{
 			var picker = NewPicker(out var box, out var drop);
